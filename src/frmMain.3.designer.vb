@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents txtFColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cmbFontNameFind As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cmbFontSizeFind As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents chkFSup As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFSub As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFHidden As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFAll As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFDblStr As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFItalic As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFSmall As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFStr As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFBold As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFUnder As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFindInHighlight As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFEngrave As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFShadow As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFEmboss As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFOutline As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNormalText As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRBold As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRItalic As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRUnder As System.Windows.Forms.CheckBox
+    Friend WithEvents bckRColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents chkRSup As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRSub As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRHidden As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRAll As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRDblStr As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRSmall As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRStr As System.Windows.Forms.CheckBox
+    Friend WithEvents chkREngrave As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRShadow As System.Windows.Forms.CheckBox
+    Friend WithEvents chkREmboss As System.Windows.Forms.CheckBox
+    Friend WithEvents chkROutline As System.Windows.Forms.CheckBox
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents My_BgWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents mnuShadow As ToolStripMenuItem
+    Friend WithEvents mnuOutline As ToolStripMenuItem
+End Class

@@ -1,0 +1,401 @@
+Imports System.IO
+Imports System.Threading.Thread
+Imports System.ComponentModel
+Imports ComponentFactory.Krypton.Toolkit
+Imports System.Drawing.Color
+Imports System.Management
+Imports System.Security.AccessControl
+Imports Microsoft.VisualBasic.FileIO
+Imports System.Runtime.CompilerServices
+
+Partial Public Class frmMain
+    Inherits Form
+
+    ''' <summary>
+    ''' The key name is compared as a string, so only the Delete key matches, with or without
+    ''' modifier keys.
+    ''' </summary>
+    Private Sub lstFiles_KeyDown1(sender As Object, e As KeyEventArgs) Handles lstFiles.KeyDown
+        If e.KeyCode.ToString = "Delete" Then
+            panelOption = "removingFiles"
+            frmOption.Text = lstAlertBox.Items(47)
+            ' ShowDialog is modal, so the status text below is set only after the dialog has
+            ' closed.
+            frmOption.ShowDialog()
+            frmOption.Update()
+            frmOption.lblStatusPro.Text = lstAlertBox.Items(47) & vbNewLine & lstAlertBox.Items(22)
+            Application.DoEvents()
+        End If
+    End Sub
+
+    Private Sub lstFiles_MouseDoubleClick1(sender As Object, e As MouseEventArgs) Handles lstFiles.MouseDoubleClick
+        Try
+            ' Opens the path in sub-item 1 with its associated program. With no selection,
+            ' SelectedIndices(0) throws and the error is ignored.
+            System.Diagnostics.Process.Start(lstFiles.Items(lstFiles.SelectedIndices(0)).SubItems(1).Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
+    Public Sub startProcess(ByVal progressFiles As Label, ByVal progressWords As Label, ByVal pbFiles As ProgressBar, ByVal pbWords As ProgressBar, ByVal progressLabel As Label)
+        ' Any runtime error in this routine moves on to the next statement, so one failing file
+        ' does not stop the batch.
+        On Error Resume Next
+
+        Dim Item As ListViewItem
+        Dim fileCount As Integer
+
+        ' ReDim takes upper bounds, so each dimension has one slot more than the counts.
+        ReDim logArray(lstFinalFiles.Items.Count, lstFindReplace.Rows.Count)
+        lstFinalFiles.HideSelection = False
+        stopProcess = False
+
+        If frmOption.chkTargetFolder.Checked Then 'create target folder if not exist
+            progressLabel.Text = lstAlertBox.Items(12).ToString  'processing
+            If Not Directory.Exists(frmOption.txtTargetFolder.Text) Then
+                Directory.CreateDirectory(frmOption.txtTargetFolder.Text)
+            End If
+        End If
+
+        passChk = ""
+        fileCtr = 1
+        fileCount = lstFinalFiles.Items.Count
+        wordCtr = 0
+        pbFiles.Maximum = fileCount
+
+        If frmOption.chkSkipPassFiles.Checked Then 'skip password-protected files option
+            passChk = "passChk"
+        End If
+
+        'loop files
+        For Each Item In lstFinalFiles.Items
+            Item.UseItemStyleForSubItems = True
+            Item.EnsureVisible()
+            Item.BackColor = RoyalBlue
+            Item.ForeColor = AliceBlue
+            FileToProcess = Item.Name
+            ' Keeps the first three characters, dot included: ".docx" gives ".do".
+            FileExtenstion = Mid(Path.GetExtension(FileToProcess), 1, 3).ToLower
+
+            _currentListViewItem = Item
+
+            Item.SubItems(1).Text = lstAlertBox.Items(41).ToString
+            lblStatus.Text = " ... " & Item.Text
+            timeStart = Now
+
+            ' This is computed before the file is processed, so the last file shows 100 % while it
+            ' is still running. For 1 of 8 files, 12.5 rounds to even and shows 12 %.
+            progressLabel.Text = CStr(Math.Round(fileCtr * 100 / fileCount)) & " %"
+            progressFiles.Text = lstAlertBox.Items(43).ToString & Item.Text 'files completed x of x  
+            pbFiles.Value = fileCtr
+            ' The worker runs only while this loop pumps messages. Waiting here keeps the batch to
+            ' one document at a time, because RunWorkerAsync throws if the worker is still busy.
+            Application.DoEvents()
+
+            'run my background processes
+            My_BgWorker.RunWorkerAsync()
+
+            'loop while my BG worker works
+            While My_BgWorker.IsBusy
+                'set counter for information
+                progressWords.Text = Item.SubItems(1).Text
+                pbWords.Value = wordCtr
+                Application.DoEvents()
+            End While
+
+            fileCtr += 1
+
+            ' errChk is set by the file routines on failure. It is cleared here so the next file
+            ' starts clean.
+            If errChk = False Then
+                timeEnd = Now
+                timeTaken = timeEnd.Subtract(timeStart)
+                minTaken = timeTaken.Minutes.ToString & " Mins " & timeTaken.Seconds.ToString & " Secs"
+                Item.SubItems(1).Text = "Completed in " & minTaken
+                Item.ForeColor = RoyalBlue
+            Else
+                Item.ForeColor = DarkRed
+                errChk = False
+            End If
+            Item.BackColor = Transparent
+            ' Stop is checked only after a file finishes, so the current file is still completed
+            ' and saved.
+            If stopProcess = True Then
+                Exit For
+            Else
+                Application.DoEvents()
+            End If
+
+        Next
+
+        lblStatus.Text = ""
+
+        If frmOption.chkTargetFolder.Checked Then
+            mnuOpenTarget.Enabled = True
+            tlbOpenTarget.Enabled = True
+        End If
+
+        releaseObjects()
+        tlbLogFile.Enabled = True
+        lblStatus.Text = ""
+    End Sub
+
+    Public Sub releaseObjects()
+        Try
+            If oWord IsNot Nothing Then
+                ' Quits without saving. Releasing the COM reference and forcing finalizers lets
+                ' the Word process exit.
+                oWord.Quit(False)
+                Runtime.InteropServices.Marshal.ReleaseComObject(oWord)
+                oWord = Nothing
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+
+    Private Sub fileOpenProcess()
+        Dim Path As String
+        Dim sFName As String
+        Dim sFileExt As String
+        Dim sFNameFinal As String
+        Dim xVar As Long
+        Dim finFormat As Integer
+        Dim x As Object
+
+        ' The source path is kept so the code can later tell whether the output path differs from
+        ' it.
+        currentFile = FileToProcess
+        oDocChk = Nothing
+        finFormat = 0
+        wordCtr = 0
+
+        If oWord Is Nothing Then
+            ' processAllWords releases Word after every file, so each file normally gets a new
+            ' Word instance.
+            oWord = CreateObject("Word.Application")
+        End If
+
+        Try
+            oWord.Visible = True
+
+            Try
+                SetText(frmOption.lblFiles, frmOption.lblFiles, lstAlertBox.Items(41).ToString)
+                Timer1.Enabled = True
+                Timer1.Start()
+
+                ' Versions below 12 use plain Open. Newer ones use OpenNoRepairDialog so no repair
+                ' prompt blocks the automation.
+                If oWord.Version < 12 Then
+                    oWord.Documents.Open(FileName:=FileToProcess, ConfirmConversions:=False, [ReadOnly]:=False, AddToRecentFiles:=False, _
+                         PasswordDocument:=passChk, PasswordTemplate:="", Revert:=False, _
+                         WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, _
+                         Encoding:=65001, OpenAndRepair:=False)
+
+                Else
+                    oWord.Documents.OpenNoRepairDialog(FileName:=FileToProcess, ConfirmConversions:=False, [ReadOnly]:=False, AddToRecentFiles:=False, _
+                         PasswordDocument:=passChk, PasswordTemplate:="", Revert:=False, _
+                         WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, _
+                         Encoding:=65001, OpenAndRepair:=False)
+                End If
+
+            Catch ex As Exception
+                ' When skipping is on, passChk is passed as the password, so a protected file
+                ' fails here instead of prompting. This test relies on the English error text.
+                If ex.Message.Contains("The password is incorrect") Then
+                    SetText(lstFiles, _currentListViewItem.SubItems(1), lstAlertBox.Items(44).ToString)
+                    errChk = True
+                    Exit Sub
+                Else
+                    ' Any other failure gets one retry with plain Open and no password.
+                    oWord.Documents.Open(FileName:=FileToProcess, ConfirmConversions:=False, [ReadOnly]:=False, AddToRecentFiles:=False, _
+                         PasswordDocument:="", PasswordTemplate:="", Revert:=False, _
+                         WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, _
+                         Encoding:=65001, OpenAndRepair:=False)
+
+                End If
+            Finally
+                Try
+                    oDocChk = oWord.ActiveDocument
+                Catch exc As Exception
+                End Try
+            End Try
+
+            ' Hides the spelling and grammar marks in Word's visible window.
+            oWord.ActiveDocument.ShowGrammaticalErrors = False
+            oWord.ActiveDocument.ShowSpellingErrors = False
+
+            If frmOption.chkTargetFolder.Checked = False Then
+                Path = System.IO.Path.GetDirectoryName(FileToProcess) & "\"
+                sFName = System.IO.Path.GetFileName(FileToProcess)
+                sFileExt = System.IO.Path.GetExtension(FileToProcess)
+                ' "C:\a\report.docx" with suffix "_new" gives "C:\a\report_new.docx".
+                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX
+                FileToProcess = Path & sFNameFinal & sFileExt
+
+                mnuOpenTarget.Enabled = False
+                tlbOpenTarget.Enabled = False
+            Else
+                If frmOption.sameFolder = True Then
+                    pathNew = System.IO.Path.GetDirectoryName(FileToProcess)
+                End If
+                Path = pathNew & "\"
+                sFName = System.IO.Path.GetFileName(FileToProcess)
+                sFileExt = System.IO.Path.GetExtension(FileToProcess)
+                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX
+                FileToProcess = Path & sFNameFinal & sFileExt
+
+                ' Adds a counter until the name is free: report_new_1.docx, then
+                ' report_new_2.docx.
+                Do While System.IO.File.Exists(FileToProcess)
+                    xVar += 1
+                    sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX & "_" & xVar
+                    FileToProcess = Path & sFNameFinal & sFileExt
+                Loop
+            End If
+
+            ' Other extensions keep 0 (wdFormatDocument).
+            If sFileExt = ".docx" Then
+                finFormat = 12 'wdFormatXMLDocument
+            ElseIf sFileExt = ".docm" Then
+                finFormat = 13 'wdFormatXMLDocumentMacroEnabled
+            ElseIf sFileExt = ".txt" Then
+                finFormat = 2 'wdFormatText
+            End If
+
+            If currentFile <> FileToProcess Then
+                SetText(frmOption.lblFiles, frmOption.lblFiles, lstAlertBox.Items(52).ToString)
+
+                ' With an empty suffix no SaveAs happens, so the later Save writes to the opened
+                ' file itself.
+                If suffiX <> "" Then
+                    Try
+                        ' SaveAs comes before any replacement, so the edits and the later Save go
+                        ' to the copy and the source stays unchanged.
+                        oWord.ActiveDocument.SaveAs(FileName:=FileToProcess, FileFormat:=finFormat, LockComments:=False, Password:="", AddToRecentFiles:=False, _
+                                WritePassword:="", ReadOnlyRecommended:=False, EmbedTrueTypeFonts:=False, _
+                                SaveNativePictureFormat:=False, SaveFormsData:=False, SaveAsAOCELetter:=False)
+
+                    Catch ex As Exception
+                        ' Retries with the folder set as Word's current directory and only the
+                        ' bare file name.
+                        oWord.ChangeFileOpenDirectory(System.IO.Path.GetDirectoryName(FileToProcess))
+                        x = System.IO.Path.GetFileName(FileToProcess)
+
+                        oWord.ActiveDocument.SaveAs(FileName:=x, FileFormat:=finFormat, LockComments:=False, Password:="", AddToRecentFiles:=False, _
+                                     WritePassword:="", ReadOnlyRecommended:=False, EmbedTrueTypeFonts:=False, _
+                                     SaveNativePictureFormat:=False, SaveFormsData:=False, SaveAsAOCELetter:=False)
+                    End Try
+                End If
+            End If
+
+            If frmOption.chkClearHighlights.Checked Then
+                SetText(lstFiles, _currentListViewItem.SubItems(1), lstAlertBox.Items(48).ToString)
+                ' Selects only the main document story, so highlights in headers, footers and
+                ' similar parts stay.
+                oWord.ActiveDocument.Select()
+                oWord.Selection.Range.HighlightColorIndex = 0 'wdNoHighlight
+            End If
+
+            AddItems(lstFilesLog, lstTemp, 0, System.IO.Path.GetFileName(FileToProcess), FileToProcess)
+
+            processAllWords()
+
+        Catch ex As Exception
+            SetText(lstFiles, _currentListViewItem.SubItems(1), ex.Message)
+            errChk = True
+        End Try
+    End Sub
+
+    Public Sub processAllWords()
+        Dim row As DataGridViewRow
+
+        Try
+
+            With lstStatusLog
+                For Each row In .Rows
+                    row.Cells("Status").Value = lstAlertBox.Items(43)
+
+                    ' The polling loop in startProcess shows this counter on pbWords.
+                    wordCtr += 1
+
+                    ' Stop skips the remaining rows, but the document is still saved below.
+                    If stopProcess = True Then
+                        Exit For
+                    Else
+                        Application.DoEvents()
+                    End If
+
+                    wordProcess(row.Cells("FindText"), _
+                                row.Cells("ReplaceText"), _
+                                row.Index + 1, _
+                                oWord, row.Cells("FindText").Value, _
+                                row.Cells("ReplaceText").Value, _
+                                row.Cells("MatchCase").Value, _
+                                row.Cells("MatchWhole").Value, _
+                                row.Cells("FindFontName").Value, _
+                                row.Cells("FindFontSize").Value, _
+                                row.Cells("Wildcard").Value, _
+                                row.Cells("FindInHighlighted").Value, _
+                                fileCtr, _
+                                row.Cells("FindDoubleStrike").Value, _
+                                row.Cells("FindHidden").Value, _
+                                row.Cells("FindSmallCaps").Value, _
+                                row.Cells("FindAllCaps").Value, _
+                                row.Cells("FindSubscript").Value, _
+                                row.Cells("FindSuperscript").Value, _
+                                row.Cells("ReplaceDoubleStrike").Value, _
+                                row.Cells("ReplaceSubs").Value, _
+                                row.Cells("ReplaceSupers").Value, _
+                                row.Cells("ReplaceSmall").Value, _
+                                row.Cells("ReplaceAll").Value, _
+                                row.Cells("ReplaceHidden").Value, _
+                                row.Cells("SoundLikeEnglish").Value, _
+                                row.Cells("AllForm").Value, _
+                                row.Cells("MainDocument").Value, _
+                                row.Cells("HeaderFooter").Value, _
+                                row.Cells("TextFrame").Value, _
+                                row.Cells("Normalize").Value, _
+                                row.Cells("FindShadow").Value, _
+                                row.Cells("FindOutline").Value, _
+                                row.Cells("FindEmboss").Value, _
+                                row.Cells("FindEngrave").Value, _
+                                row.Cells("ReplaceShadow").Value, _
+                                row.Cells("ReplaceOutline").Value, _
+                                row.Cells("ReplaceEmboss").Value, _
+                                row.Cells("ReplaceEngrave").Value, _
+                                row.Cells("TransBG").Value, _
+                                row.Cells("Extra").Value, _
+                                row.Cells("Empty").Value, _
+                                row.Cells("Status"), _
+                                row.Cells("FootNotes").Value)
+
+                Next
+            End With
+
+            SetText(lstFiles, _currentListViewItem.SubItems(1), lstAlertBox.Items(52))
+            ' Saves to the path from the last SaveAs, or to the opened file if none happened.
+            oWord.ActiveDocument.Save()
+
+            SetText(lstFiles, _currentListViewItem.SubItems(1), lstAlertBox.Items(9))
+            oWord.ActiveDocument.ShowGrammaticalErrors = False
+            oWord.ActiveDocument.ShowSpellingErrors = False
+            ' Word is quit after every file, so the next file opens in a new instance.
+            releaseObjects()
+
+        Catch ex As Exception
+            SetText(lstFiles, _currentListViewItem.SubItems(1), ex.Message)
+            errChk = True
+
+        End Try
+
+    End Sub
+
+
+End Class

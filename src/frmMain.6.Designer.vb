@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tlbFindEngrave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbFindHidden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbFindSmallCaps As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbFindSuperscript As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbFindSubscript As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbFindDoublestrike As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceFont As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceHighlight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceAdvanceMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceNormal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceSmallCaps As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceSuperscript As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceSubscript As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceDoublestrike As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceShadow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceOutline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceEmboss As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceEngrave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceHidden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbFindAllCaps As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceAllCaps As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents tlbFindColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbReplaceColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lstFindReplace As System.Windows.Forms.DataGridView
+    Friend WithEvents mnuAWF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents lstFilesLog As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents mnuEF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabMain As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents imageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlbShowWordPanel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnCloseTemp As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents lstStatusLog As System.Windows.Forms.DataGridView
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+End Class

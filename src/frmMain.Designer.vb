@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tblFormatting As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents menuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panelFiles2 As System.Windows.Forms.Panel
+    Friend WithEvents lstFiles As System.Windows.Forms.ListView
+    Friend WithEvents clmFileName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents panelFinal2 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents mnuFO As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnuMC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMW As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSLE As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mmnuFRO As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHAF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDS As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSub As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNormalText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents chkBold As System.Windows.Forms.ToolStripButton
+    Friend WithEvents chkUnderline As System.Windows.Forms.ToolStripButton
+    Friend WithEvents chkItalic As System.Windows.Forms.ToolStripButton
+    Friend WithEvents chkStrike As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bckColorRC As AC.ExtendedRenderer.Toolkit.KryptonColorButtonToolStripMenuItem
+    Friend WithEvents textColorRC As AC.ExtendedRenderer.Toolkit.KryptonColorButtonToolStripMenuItem
+    Friend WithEvents btnApply As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents cmbEditText As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents btnUpdateText As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnCancelBar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ctxFindSpecial As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxFindMenuPM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxFindMenuTC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxFindMenuAD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxFindMenuAL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxFindMenuMLB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxFindMenuAC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxReplaceSpecial As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxReplacePM As System.Windows.Forms.ToolStripMenuItem
+End Class
