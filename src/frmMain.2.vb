@@ -100,10 +100,10 @@ Partial Public Class frmMain
                 des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add("")
                 des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add("")
                 des_ctrl1.Items.Add(FilePath, Filename, i)
-                des_ctrl1.items(des_ctrl.Items.Count - 1).subitems.add(FilePath)
-                des_ctrl1.items(des_ctrl.Items.Count - 1).subitems.add("")
-                des_ctrl1.items(des_ctrl.Items.Count - 1).subitems.add("")
-                des_ctrl1.items(des_ctrl.Items.Count - 1).subitems.add("")
+                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add(FilePath)
+                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
+                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
+                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
             End If
         End If
     End Sub

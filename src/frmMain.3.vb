@@ -284,7 +284,7 @@ Partial Public Class frmMain
                     xlsdoc.Close(False)
                     xlsdoc = Nothing
                     word.Quit()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(word)
+                    If System.Runtime.InteropServices.Marshal.IsComObject(word) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(word)
                     word = Nothing
 
                     ' Collecting and waiting for finalizers releases any remaining COM references,

@@ -386,7 +386,7 @@ Partial Public Class frmMain
                     ' Each record is trimmed to drop whitespace between records. The row index is
                     ' rowsAdded - 1, so with 10 existing rows in append mode the first loaded
                     ' record fills row index 10.
-                    AddWordsFromSavedFiles(Trim(itmLoadedWords), rowsAdded - 1, loadWithFormat)
+                    AddWordsFromSavedFiles(Trim(itmLoadedWords), rowsAdded - 1, Not loadWithFormat)
                 Next
             End If
         Catch ex As Exception

@@ -493,7 +493,7 @@ Partial Public Class frmMain
     ''' Sends the e-mail together with the disk, MAC and processor IDs and the product code to
     ''' "get/license", then returns what SourceContains gives back.
     ''' </summary>
-    Private Function GetLicenseSetTrial(ByVal email As String) As String
+    Friend Function GetLicenseSetTrial(ByVal email As String) As String
         Dim oReg As New WebConnectClass.UserObj
         oReg.Email = email
         oReg.HddID = GlobalVariables.HardDrive_ID
@@ -502,5 +502,40 @@ Partial Public Class frmMain
         oReg.ProductCode = GlobalVariables.ProductCode
         Return WebConnectClass.SourceContains("get/license", oReg)
     End Function
+
+    ''' <summary>
+    ''' The licence check: asks the licence service for the e-mail saved in the registry on
+    ''' BackgroundWorker2, so the window is not held up, keeps the answer in source and sets
+    ''' IsRegistered from it.
+    ''' </summary>
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        BackgroundWorker2.RunWorkerAsync()
+    End Sub
+
+    Private Sub BackgroundWorker2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Dim email As String = ""
+        Dim key As RegistryKey = GlobalRegistry.OpenRegistry()
+        If key IsNot Nothing Then
+            email = key.GetValue("email", "")
+            key.Close()
+        End If
+        Dim answer As String = GetLicenseSetTrial(email)
+        IsRegistered = Newtonsoft.Json.Linq.JObject.Parse(answer).Value(Of Boolean)("valid")
+        source = answer
+    End Sub
+
+    ''' <summary>
+    ''' Removes the licence details saved in the registry; the copy is unregistered from then on.
+    ''' </summary>
+    Private Sub mnuDeactivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeactivate.Click
+        Dim key As RegistryKey = GlobalRegistry.OpenRegistry()
+        If key IsNot Nothing Then
+            key.DeleteValue("email", False)
+            key.Close()
+        End If
+        IsRegistered = False
+        MessageBoxPatcher.PatchMsgBox(lstAlertBox.Items(67).ToString)
+        MsgBox(lstAlertBox.Items(70), MsgBoxStyle.Information, lstAlertBox.Items(61))
+    End Sub
 
 End Class
