@@ -49,6 +49,7 @@ Partial Class frmMain
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tlbFindSpecial As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents tlbReplaceSpecial As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents tlbAddSet As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem

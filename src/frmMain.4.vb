@@ -397,5 +397,142 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Runs one find/replace pair over the parts of the active document that the pair names, and
+    ''' records whether anything was replaced in the pair's Status cell and in logArray.
+    ''' </summary>
+    Public Sub wordProcess(ByVal findCell As DataGridViewCell, ByVal replaceCell As DataGridViewCell, ByVal wordNo As Integer, _
+                           ByVal wdApp As Object, ByVal findWord As String, ByVal replaceWord As String, _
+                           ByVal mCase As Boolean, ByVal mWhole As Boolean, ByVal fFontName As String, ByVal fFontSize As String, _
+                           ByVal wildCards As Boolean, ByVal inHighlighted As Boolean, ByVal fileNo As Integer, _
+                           ByVal fDoubleStrike As Boolean, ByVal fHidden As Boolean, ByVal fSmallCaps As Boolean, ByVal fAllCaps As Boolean, _
+                           ByVal fSubscript As Boolean, ByVal fSuperscript As Boolean, _
+                           ByVal rDoubleStrike As Boolean, ByVal rSubscript As Boolean, ByVal rSuperscript As Boolean, _
+                           ByVal rSmallCaps As Boolean, ByVal rAllCaps As Boolean, ByVal rHidden As Boolean, _
+                           ByVal soundsLike As Boolean, ByVal allForms As Boolean, _
+                           ByVal inMain As Boolean, ByVal inHeaderFooter As Boolean, ByVal inTextFrame As Boolean, ByVal normalText As Boolean, _
+                           ByVal fShadow As Boolean, ByVal fOutline As Boolean, ByVal fEmboss As Boolean, ByVal fEngrave As Boolean, _
+                           ByVal rShadow As Boolean, ByVal rOutline As Boolean, ByVal rEmboss As Boolean, ByVal rEngrave As Boolean, _
+                           ByVal transBG As Boolean, ByVal noColor As Boolean, ByVal replaceEmpty As Boolean, _
+                           ByVal statusCell As DataGridViewCell, ByVal inNotes As Boolean)
+        Dim result As String
+
+        Try
+            Dim fFont As Font = findCell.Style.Font
+            Dim rFont As Font = replaceCell.Style.Font
+            Dim rFontName As String = replaceCell.OwningRow.Cells("ReplaceFontName").Value
+            Dim rFontSize As String = replaceCell.OwningRow.Cells("ReplaceFontSize").Value
+            Dim stories As New List(Of Integer)
+            Dim oRange As Object
+
+            ' Word's story types: 1 main text, 2 footnotes, 3 endnotes, 5 text frames, 6-11 the
+            ' even, primary and first-page headers and footers.
+            If inMain Then stories.Add(1)
+            If inHeaderFooter Then stories.AddRange({6, 7, 8, 9, 10, 11})
+            If inTextFrame Then stories.Add(5)
+            If inNotes Then stories.AddRange({2, 3})
+
+            ' colorCode gives 0 for white when the background is transparent.
+            transparentBG = transBG
+            foundText = False
+
+            For Each storyType As Integer In stories
+                ' Word fails on a story the document lacks; that part is skipped.
+                Try
+                    oRange = wdApp.ActiveDocument.StoryRanges(storyType)
+                Catch ex As Exception
+                    Continue For
+                End Try
+
+                With oRange.Find
+                    .ClearFormatting()
+                    .Text = findWord
+                    .Forward = True
+                    .Wrap = 0 'wdFindStop
+                    .Format = True
+                    .MatchCase = mCase
+                    .MatchWholeWord = mWhole
+                    .MatchWildcards = wildCards
+                    .MatchSoundsLike = soundsLike
+                    .MatchAllWordForms = allForms
+
+                    ' Only what the pair asks for is looked for; anything left unset matches any
+                    ' text. Black is the colour the format reset gives, so it means any colour.
+                    If fFont.Bold Then .Font.Bold = True
+                    If fFont.Italic Then .Font.Italic = True
+                    If fFont.Underline Then .Font.Underline = 1 'wdUnderlineSingle
+                    If fFont.Strikeout Then .Font.StrikeThrough = True
+                    If Not findCell.Style.ForeColor.IsEmpty And findCell.Style.ForeColor.ToArgb <> Black.ToArgb Then
+                        .Font.Color = ColorTranslator.ToOle(findCell.Style.ForeColor)
+                    End If
+                    If fFontName <> "Default Font" Then .Font.Name = fFontName
+                    If fFontSize <> "Auto" Then .Font.Size = CSng(fFontSize)
+                    If fDoubleStrike Then .Font.DoubleStrikeThrough = True
+                    If fHidden Then .Font.Hidden = True
+                    If fSmallCaps Then .Font.SmallCaps = True
+                    If fAllCaps Then .Font.AllCaps = True
+                    If fSubscript Then .Font.Subscript = True
+                    If fSuperscript Then .Font.Superscript = True
+                    If fShadow Then .Font.Shadow = True
+                    If fOutline Then .Font.Outline = True
+                    If fEmboss Then .Font.Emboss = True
+                    If fEngrave Then .Font.Engrave = True
+                    If inHighlighted Then .Highlight = True
+
+                    .Replacement.ClearFormatting()
+                    If replaceEmpty Then
+                        .Replacement.Text = ""
+                    Else
+                        .Replacement.Text = replaceWord
+                    End If
+
+                    ' A ticked style is applied. With Normalize the unticked ones are switched
+                    ' off too, so the replaced text ends up plain.
+                    With .Replacement.Font
+                        If normalText Or rFont.Bold Then .Bold = rFont.Bold
+                        If normalText Or rFont.Italic Then .Italic = rFont.Italic
+                        If normalText Or rFont.Underline Then .Underline = IIf(rFont.Underline, 1, 0) 'wdUnderlineSingle, wdUnderlineNone
+                        If normalText Or rFont.Strikeout Then .StrikeThrough = rFont.Strikeout
+                        If normalText Or rDoubleStrike Then .DoubleStrikeThrough = rDoubleStrike
+                        If normalText Or rHidden Then .Hidden = rHidden
+                        If normalText Or rSmallCaps Then .SmallCaps = rSmallCaps
+                        If normalText Or rAllCaps Then .AllCaps = rAllCaps
+                        If normalText Or rSubscript Then .Subscript = rSubscript
+                        If normalText Or rSuperscript Then .Superscript = rSuperscript
+                        If normalText Or rShadow Then .Shadow = rShadow
+                        If normalText Or rOutline Then .Outline = rOutline
+                        If normalText Or rEmboss Then .Emboss = rEmboss
+                        If normalText Or rEngrave Then .Engrave = rEngrave
+                        If Not noColor Then .Color = ColorTranslator.ToOle(replaceCell.Style.ForeColor)
+                        If rFontName <> "Default Font" Then .Name = rFontName
+                        If rFontSize <> "Auto" Then .Size = CSng(rFontSize)
+                    End With
+
+                    ' Replace highlights in the default highlight colour, taken from the replace
+                    ' cell's back colour.
+                    If Not transBG Then
+                        wdApp.Options.DefaultHighlightColorIndex = CInt(colorCode(replaceCell.Style.BackColor.ToString))
+                        .Replacement.Highlight = True
+                    End If
+
+                    If .Execute(Replace:=2) Then foundText = True 'wdReplaceAll
+                End With
+            Next
+
+            If foundText Then
+                result = lstAlertBox.Items(10).ToString 'replaced
+            Else
+                result = lstAlertBox.Items(11).ToString 'not found
+            End If
+
+        Catch ex As Exception
+            result = ex.Message
+        End Try
+
+        ' logArray counts files from 0, while fileCtr starts at 1.
+        logArray(fileNo - 1, wordNo - 1) = result
+        Me.Invoke(New MethodInvoker(Sub() statusCell.Value = result))
+    End Sub
+
 
 End Class
