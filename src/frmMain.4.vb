@@ -160,6 +160,20 @@ Partial Public Class frmMain
     End Sub
 
 
+    Private _runOptions As Global.AdvWordFindReplacePro6.frmOption
+
+    ''' <summary>
+    ''' The options dialog the UI thread opens. A default instance belongs to the thread that asks
+    ''' for it, and fileOpenProcess reads the run's options on My_BgWorker's thread, so every use
+    ''' here goes to the UI thread's dialog.
+    ''' </summary>
+    Private ReadOnly Property frmOption As Global.AdvWordFindReplacePro6.frmOption
+        Get
+            If _runOptions Is Nothing Then _runOptions = My.Forms.frmOption
+            Return _runOptions
+        End Get
+    End Property
+
     Private Sub fileOpenProcess()
         Dim Path As String
         Dim sFName As String

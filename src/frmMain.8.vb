@@ -296,7 +296,7 @@ Partial Public Class frmMain
 
             rtfWordList.Text = joinedKeys.ToString()
             rtfWordList.Update()
-            ' The stream type must stay UnicodePlainText to match the LoadFile call in
+            ' The stream type must stay UnicodePlainText to match the Unicode read in
             ' importWords. An existing file at this path is overwritten.
             rtfWordList.SaveFile(fileWordList, RichTextBoxStreamType.UnicodePlainText)
             Application.DoEvents()
@@ -341,7 +341,7 @@ Partial Public Class frmMain
                 Application.DoEvents()
 
                 rtfWordList.Text = "" 'reset
-                rtfWordList.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.UnicodePlainText)
+                rtfWordList.Text = IO.File.ReadAllText(OpenFileDialog1.FileName, System.Text.Encoding.Unicode)
                 Dim docContent As String = rtfWordList.Text
                 'Break row by "|#-#|"
                 Dim arrLoadedWords() As String = docContent.Split(New String() {"|#-#|"}, System.StringSplitOptions.RemoveEmptyEntries)
