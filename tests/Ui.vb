@@ -1,0 +1,142 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test's body on a thread of its own, as the program's UI thread (the forms' default
+''' instances belong to the thread that first asks for them), and answers the dialogs the body
+''' opens, in the order they are queued. A message box nobody queued an answer for is closed
+''' with its first button. The text of every message box shown is kept in Messages.
+''' </summary>
+Public Class Ui
+    Public Shared ReadOnly Messages As New List(Of String)
+    Private Shared ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
+    Private Shared ReadOnly seen As New HashSet(Of Form)
+
+    Public Shared ReadOnly Property Main As frmMain
+        Get
+            Return AdvWordFindReplacePro6.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Options As frmOption
+        Get
+            Return AdvWordFindReplacePro6.My.MyProject.Forms.frmOption
+        End Get
+    End Property
+
+    Public Shared Sub Run(ByVal body As Action, Optional ByVal showMain As Boolean = True)
+        Dim failure As Exception = Nothing
+        Dim thread As New Threading.Thread(
+            Sub()
+                Messages.Clear()
+                answers.Clear()
+                seen.Clear()
+                GlobalVariables.IsRegistered = False
+                Dim timer As New Timer With {.Interval = 100}
+                AddHandler timer.Tick, AddressOf Answer
+                timer.Start()
+                Try
+                    If showMain Then
+                        Main.Show()
+                        Application.DoEvents()
+                    End If
+                    body()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    timer.Stop()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Hide()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.Start()
+        If Not thread.Join(180000) Then Throw New TimeoutException("The test's UI thread did not end.")
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>A new empty folder holding the given text files (name, text, name, text ...).</summary>
+    Public Shared Function Folder(ByVal ParamArray namesAndTexts As String()) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "awfr-test-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(path)
+        For i As Integer = 0 To namesAndTexts.Length - 2 Step 2
+            IO.File.WriteAllText(IO.Path.Combine(path, namesAndTexts(i)), namesAndTexts(i + 1))
+        Next
+        Return path
+    End Function
+
+    ''' <summary>Adds the given files through Add Files, as a user picks them in its dialog.</summary>
+    Public Shared Sub AddFiles(ByVal ParamArray paths As String())
+        AnswerFileDialog(paths)
+        Main.tlbAddFiles.PerformClick()
+    End Sub
+
+    ''' <summary>Pumps messages until the condition holds or the time runs out.</summary>
+    Public Shared Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20) As Boolean
+        Dim endTime As Date = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > endTime Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>Clicks the message box button at the given position (0 is the first).</summary>
+    Public Shared Sub AnswerMessage(ByVal button As Integer)
+        answers.Enqueue(Function(f)
+                            If Not IsMessageBox(f) Then Return False
+                            Buttons(f)(button).PerformClick()
+                            Return True
+                        End Function)
+    End Sub
+
+    ''' <summary>Types the given paths into the next open or save dialog and accepts it.</summary>
+    Public Shared Sub AnswerFileDialog(ByVal ParamArray paths As String())
+        answers.Enqueue(Function(f)
+                            Dim name As ComboBox = f.Controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            If name Is Nothing OrElse IsMessageBox(f) Then Return False
+                            name.Text = If(paths.Length = 1, paths(0), String.Join(" ", paths.Select(Function(p) """" & p & """")))
+                            Buttons(f).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                            Return True
+                        End Function)
+    End Sub
+
+    ''' <summary>Hands the next form of type T that opens to the given action.</summary>
+    Public Shared Sub AnswerForm(Of T As Form)(ByVal action As Action(Of T))
+        answers.Enqueue(Function(f)
+                            If Not TypeOf f Is T Then Return False
+                            action(CType(f, T))
+                            Return True
+                        End Function)
+    End Sub
+
+    Private Shared Function IsMessageBox(ByVal f As Form) As Boolean
+        Return f.GetType().Name = "MessageBoxForm"
+    End Function
+
+    Private Shared Function Buttons(ByVal f As Form) As List(Of Button)
+        Return f.Controls.OfType(Of Button).ToList()
+    End Function
+
+    Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog that was closed may be shown again, as frmOption is.
+        seen.RemoveWhere(Function(f) Not f.Visible)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse seen.Contains(f) OrElse f Is Main Then Continue For
+            If IsMessageBox(f) Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+            End If
+            If answers.Count > 0 AndAlso answers.Peek()(f) Then
+                seen.Add(f)
+                answers.Dequeue()
+            ElseIf IsMessageBox(f) Then
+                seen.Add(f)
+                Buttons(f)(0).PerformClick()
+            End If
+        Next
+    End Sub
+End Class
