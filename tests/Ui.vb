@@ -3,8 +3,8 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a test's body on a thread of its own, as the program's UI thread (the forms' default
-''' instances belong to the thread that first asks for them), and answers the dialogs the body
+''' Runs a test's body on the UI thread, where the forms' default instances live (they belong to
+''' the thread that asks for them), with no form open at first, and answers the dialogs the body
 ''' opens, in the order they are queued. A message box nobody queued an answer for is closed
 ''' with its first button. The text of every message box shown is kept in Messages.
 ''' </summary>
@@ -12,6 +12,8 @@ Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
     Private Shared ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
     Private Shared ReadOnly seen As New HashSet(Of Form)
+    Private Shared ReadOnly work As New Concurrent.BlockingCollection(Of Action)
+    Private Shared uiThread As Threading.Thread
 
     Public Shared ReadOnly Property Main As frmMain
         Get
@@ -27,34 +29,46 @@ Public Class Ui
 
     Public Shared Sub Run(ByVal body As Action, Optional ByVal showMain As Boolean = True)
         Dim failure As Exception = Nothing
-        Dim thread As New Threading.Thread(
-            Sub()
-                Messages.Clear()
-                answers.Clear()
-                seen.Clear()
-                GlobalVariables.IsRegistered = False
-                Dim timer As New Timer With {.Interval = 100}
-                AddHandler timer.Tick, AddressOf Answer
-                timer.Start()
-                Try
-                    If showMain Then
-                        Main.Show()
-                        Application.DoEvents()
-                    End If
-                    body()
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    timer.Stop()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        f.Hide()
-                        f.Dispose()
-                    Next
-                End Try
-            End Sub)
-        thread.SetApartmentState(Threading.ApartmentState.STA)
-        thread.Start()
-        If Not thread.Join(180000) Then Throw New TimeoutException("The test's UI thread did not end.")
+        Dim done As New Threading.ManualResetEventSlim()
+        ' One thread serves every test: under Mono, Windows Forms posts the BackgroundWorkers'
+        ' completions to the first thread that used them.
+        If uiThread Is Nothing Then
+            uiThread = New Threading.Thread(Sub()
+                                                For Each job As Action In work.GetConsumingEnumerable()
+                                                    job()
+                                                Next
+                                            End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(Threading.ApartmentState.STA)
+            uiThread.Start()
+        End If
+        work.Add(Sub()
+                     Messages.Clear()
+                     answers.Clear()
+                     seen.Clear()
+                     GlobalVariables.IsRegistered = False
+                     Threading.Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.InvariantCulture
+                     Dim timer As New Timer With {.Interval = 100}
+                     AddHandler timer.Tick, AddressOf Answer
+                     timer.Start()
+                     Try
+                         If showMain Then
+                             Main.Show()
+                             Application.DoEvents()
+                         End If
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         timer.Stop()
+                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                             f.Hide()
+                             f.Dispose()
+                         Next
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(180000) Then Throw New TimeoutException("The test's UI thread did not end.")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
@@ -105,6 +119,17 @@ Public Class Ui
                         End Function)
     End Sub
 
+    ''' <summary>Picks the given folder in the next folder dialog (Nothing cancels it).</summary>
+    Public Shared Sub AnswerFolderDialog(ByVal dialog As FolderBrowserDialog, ByVal path As String)
+        answers.Enqueue(Function(f)
+                            If Not f.Controls.Cast(Of Control).Any(Function(c) c.GetType().Name = "FolderBrowserTreeView") Then Return False
+                            Buttons(f).First(Function(b) b.Text = If(path Is Nothing, "Cancel", "OK")).PerformClick()
+                            ' The dialog ends once this tick is over, with the folder the user picked.
+                            If path IsNot Nothing Then dialog.SelectedPath = path
+                            Return True
+                        End Function)
+    End Sub
+
     ''' <summary>Hands the next form of type T that opens to the given action.</summary>
     Public Shared Sub AnswerForm(Of T As Form)(ByVal action As Action(Of T))
         answers.Enqueue(Function(f)
@@ -122,19 +147,29 @@ Public Class Ui
         Return f.Controls.OfType(Of Button).ToList()
     End Function
 
+    ''' <summary>A dialog that closes may be shown again, as frmOption and the file dialogs are.</summary>
+    Private Shared Sub Answered(ByVal f As Form)
+        Dim hidden As EventHandler = Nothing
+        hidden = Sub()
+                     If f.Visible Then Return
+                     seen.Remove(f)
+                     RemoveHandler f.VisibleChanged, hidden
+                 End Sub
+        seen.Add(f)
+        AddHandler f.VisibleChanged, hidden
+    End Sub
+
     Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        ' A dialog that was closed may be shown again, as frmOption is.
-        seen.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse seen.Contains(f) OrElse f Is Main Then Continue For
             If IsMessageBox(f) Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
             End If
             If answers.Count > 0 AndAlso answers.Peek()(f) Then
-                seen.Add(f)
+                Answered(f)
                 answers.Dequeue()
             ElseIf IsMessageBox(f) Then
-                seen.Add(f)
+                Answered(f)
                 Buttons(f)(0).PerformClick()
             End If
         Next
