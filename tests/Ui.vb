@@ -6,11 +6,12 @@ Imports System.Reflection
 ''' Runs a test's body on the UI thread, where the forms' default instances live (they belong to
 ''' the thread that asks for them), with no form open at first, and answers the dialogs the body
 ''' opens, in the order they are queued. A message box nobody queued an answer for is closed
-''' with its first button. The text of every message box shown is kept in Messages.
+''' with its first button. The text of every message box shown is kept in Messages. An answer
+''' runs after the timer's tick, because a dialog it opens would otherwise stop the timer.
 ''' </summary>
 Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
-    Private Shared ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
+    Private Shared ReadOnly answers As New Queue(Of Func(Of Form, Action))
     Private Shared ReadOnly seen As New HashSet(Of Form)
     Private Shared ReadOnly work As New Concurrent.BlockingCollection(Of Action)
     Private Shared uiThread As Threading.Thread
@@ -88,6 +89,18 @@ Public Class Ui
         Main.tlbAddFiles.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Adds a pair on step 2, as a user types it and clicks Add. Step 2 opens only once there are
+    ''' files, so a file is added first where the list has none.
+    ''' </summary>
+    Public Shared Sub AddPair(ByVal find As String, ByVal replace As String)
+        If Main.lstFiles.Items.Count = 0 Then AddFiles(IO.Path.Combine(Folder("a.txt", ""), "a.txt"))
+        Main.tabMain.SelectedIndex = 1
+        Main.txtFindWord.Text = find
+        Main.txtReplaceWord.Text = replace
+        Main.btnAddSet.PerformClick()
+    End Sub
+
     ''' <summary>Pumps messages until the condition holds or the time runs out.</summary>
     Public Shared Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20) As Boolean
         Dim endTime As Date = Now.AddSeconds(seconds)
@@ -101,42 +114,36 @@ Public Class Ui
 
     ''' <summary>Clicks the message box button at the given position (0 is the first).</summary>
     Public Shared Sub AnswerMessage(ByVal button As Integer)
-        answers.Enqueue(Function(f)
-                            If Not IsMessageBox(f) Then Return False
-                            Buttons(f)(button).PerformClick()
-                            Return True
-                        End Function)
+        answers.Enqueue(Function(f) If(IsMessageBox(f), Sub() Buttons(f)(button).PerformClick(), Nothing))
     End Sub
 
     ''' <summary>Types the given paths into the next open or save dialog and accepts it.</summary>
     Public Shared Sub AnswerFileDialog(ByVal ParamArray paths As String())
         answers.Enqueue(Function(f)
                             Dim name As ComboBox = f.Controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                            If name Is Nothing OrElse IsMessageBox(f) Then Return False
-                            name.Text = If(paths.Length = 1, paths(0), String.Join(" ", paths.Select(Function(p) """" & p & """")))
-                            Buttons(f).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
-                            Return True
+                            If name Is Nothing OrElse IsMessageBox(f) Then Return Nothing
+                            Return Sub()
+                                       name.Text = If(paths.Length = 1, paths(0), String.Join(" ", paths.Select(Function(p) """" & p & """")))
+                                       Buttons(f).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                                   End Sub
                         End Function)
     End Sub
 
     ''' <summary>Picks the given folder in the next folder dialog (Nothing cancels it).</summary>
     Public Shared Sub AnswerFolderDialog(ByVal dialog As FolderBrowserDialog, ByVal path As String)
         answers.Enqueue(Function(f)
-                            If Not f.Controls.Cast(Of Control).Any(Function(c) c.GetType().Name = "FolderBrowserTreeView") Then Return False
-                            Buttons(f).First(Function(b) b.Text = If(path Is Nothing, "Cancel", "OK")).PerformClick()
-                            ' The dialog ends once this tick is over, with the folder the user picked.
-                            If path IsNot Nothing Then dialog.SelectedPath = path
-                            Return True
+                            If Not f.Controls.Cast(Of Control).Any(Function(c) c.GetType().Name = "FolderBrowserTreeView") Then Return Nothing
+                            Return Sub()
+                                       Buttons(f).First(Function(b) b.Text = If(path Is Nothing, "Cancel", "OK")).PerformClick()
+                                       ' The dialog ends once this call is over, with the folder the user picked.
+                                       If path IsNot Nothing Then dialog.SelectedPath = path
+                                   End Sub
                         End Function)
     End Sub
 
     ''' <summary>Hands the next form of type T that opens to the given action.</summary>
     Public Shared Sub AnswerForm(Of T As Form)(ByVal action As Action(Of T))
-        answers.Enqueue(Function(f)
-                            If Not TypeOf f Is T Then Return False
-                            action(CType(f, T))
-                            Return True
-                        End Function)
+        answers.Enqueue(Function(f) If(TypeOf f Is T, Sub() action(CType(f, T)), Nothing))
     End Sub
 
     Private Shared Function IsMessageBox(ByVal f As Form) As Boolean
@@ -165,9 +172,11 @@ Public Class Ui
             If IsMessageBox(f) Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
             End If
-            If answers.Count > 0 AndAlso answers.Peek()(f) Then
+            Dim reply As Action = If(answers.Count > 0, answers.Peek()(f), Nothing)
+            If reply IsNot Nothing Then
                 Answered(f)
                 answers.Dequeue()
+                f.BeginInvoke(reply)
             ElseIf IsMessageBox(f) Then
                 Answered(f)
                 Buttons(f)(0).PerformClick()
