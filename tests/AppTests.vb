@@ -66,4 +66,53 @@ Public Class AppTests
                    Assert.Equal({"Do you want to exit?"}, Ui.Messages)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsVersion()
+        Dim version As String = ""
+        Ui.Run(Sub()
+                   Ui.AnswerForm(Of AboutBox1)(Sub(f)
+                                                   version = f.LabelVersion.Text
+                                                   f.OKButton.PerformClick()
+                                               End Sub)
+                   Ui.Main.AboutToolStripMenuItem.PerformClick()
+               End Sub)
+        Assert.Equal("Version 6.0.0.0", version)
+    End Sub
+
+    <Fact>
+    Public Sub ActivationIsRefusedAndDeactivationForgetsTheLicence()
+        Dim answer As String = ""
+        Ui.Run(Sub()
+                   SaveSetting("email", Nothing)
+                   Ui.AnswerForm(Of BuyForm)(Sub(f)
+                                                 f.txtEmail.Text = "buyer@example.com"
+                                                 f.btnActivate.PerformClick()
+                                                 answer = f.lblAnswer.Text
+                                                 f.btnClose.PerformClick()
+                                             End Sub)
+                   Ui.Main.mnuActivate.PerformClick()
+                   Assert.False(GlobalVariables.IsRegistered)
+                   Assert.Null(ReadSetting("email"))
+
+                   SaveSetting("email", "buyer@example.com")
+                   Ui.Main.mnuDeactivate.PerformClick()
+                   Assert.Null(ReadSetting("email"))
+                   Assert.Equal({"This copy has been deactivated."}, Ui.Messages)
+               End Sub)
+        Assert.Equal("The licence service refused the request.", answer)
+    End Sub
+
+    <Fact>
+    Public Sub ADeclinedLanguageSwitchKeepsTheLanguage()
+        Ui.Run(Sub()
+                   SaveSetting("defLang", "en")
+                   GlobalVariables.DefaultLanguage = "en"
+                   Ui.AnswerMessage(1)
+                   Ui.Main.SpanishMenuItem.PerformClick()
+                   Assert.Equal("en", ReadSetting("defLang"))
+                   Assert.Equal("en", GlobalVariables.DefaultLanguage)
+                   Assert.Equal({"The program will restart to switch the language. Continue?"}, Ui.Messages)
+               End Sub)
+    End Sub
 End Class
