@@ -22,12 +22,6 @@ Public Class Ui
         End Get
     End Property
 
-    Public Shared ReadOnly Property Options As frmOption
-        Get
-            Return AdvWordFindReplacePro6.My.MyProject.Forms.frmOption
-        End Get
-    End Property
-
     Public Shared Sub Run(ByVal body As Action, Optional ByVal showMain As Boolean = True)
         Dim failure As Exception = Nothing
         Dim done As New Threading.ManualResetEventSlim()
