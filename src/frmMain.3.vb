@@ -138,6 +138,8 @@ Partial Public Class frmMain
             End If
             progressLabel.Text = lstAlertBox.Items(46).ToString & vbCrLf & itm.Text.ToString
             itm.Remove()
+            ' The backup goes too, so a filter or Revert does not bring the file back.
+            lstOriginalBackup.Items.RemoveByKey(itm.Name)
             Application.DoEvents()
         Next
         lblFiles.Text = lstAlertBox.Items(57).ToString & lstFiles.Items.Count.ToString

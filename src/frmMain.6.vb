@@ -373,7 +373,7 @@ Partial Public Class frmMain
          lstFiles.Items.Clear()
          Dim extensionPath, extensionName As String
          For Each item As ListViewItem In lstOriginalBackup.Items
-            extensionPath = Path.GetExtension(item.Text)
+            extensionPath = Path.GetExtension(item.Text).ToLower
             extensionName = extensionPath & "/"
             ' chkExtension is a list of extensions, each ending in "/", such as ".docx/.doc/".
             ' Adding "/" to the file's extension stops a prefix match: ".doc/" is found in that

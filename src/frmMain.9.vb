@@ -5,14 +5,14 @@ Partial Public Class frmMain
 
 #Region "Load/Close Form"
     ''' <summary>
-    ''' Splits one saved line on "|". Empty fields are dropped by the split, so every field must be
-    ''' non-empty for the indexes below to line up. Under On Error Resume Next, a field that is
+    ''' Splits one saved line on "|". Empty fields are kept, so an empty text keeps its place and
+    ''' the indexes below line up. Under On Error Resume Next, a field that is
     ''' missing or fails to convert leaves its cell as it was, and the remaining cells still load.
     ''' </summary>
     Private Sub AddWordsFromSavedFiles(ByVal str As String, ByVal ctr As Integer, ByVal wdOnly As Boolean)
         On Error Resume Next
         Dim sFields() As String = {"|"}
-        Dim words() As Object = str.Split(sFields, StringSplitOptions.RemoveEmptyEntries)
+        Dim words() As Object = str.Split(sFields, StringSplitOptions.None)
         ' When only words are wanted, just field 0 (find text) and field 9 (replace text) are
         ' read. Both get the same Trebuchet MS 9pt regular black-on-white look that Clear
         ' Formatting applies.
@@ -168,11 +168,11 @@ Partial Public Class frmMain
             Exit Sub
         End If
         panelFormat.Visible = False
-        ' Each selected cell removes its own row. A removal that throws is skipped and the loop
-        ' goes on.
-        For Each Cell As DataGridViewCell In lstFindReplace.SelectedCells
+        ' Each row with a selected cell is removed once. A removal that throws is skipped and the
+        ' loop goes on.
+        For Each Row As DataGridViewRow In lstFindReplace.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.OwningRow).Distinct().ToList()
             Try
-                lstFindReplace.Rows.RemoveAt(Cell.RowIndex)
+                lstFindReplace.Rows.Remove(Row)
             Catch ex As Exception
 
             End Try

@@ -80,6 +80,8 @@ Public Class frmOption
         pbFiles.Visible = bars
         lblProgress.Visible = bars
         pbWords.Visible = panelOption = "start"
+        ' Only loading files (loadFilesToList) honours a pause.
+        btnPause.Visible = panelOption = "progressFiles" Or panelOption = "folderOption"
         panelProcessing.Location = New Point(2, 2)
         ControlBox = False
         ClientSize = New Size(panelProcessing.Width + 4, panelProcessing.Height + 4)

@@ -113,4 +113,75 @@ Public Class FileListTests
                    Assert.All(Ui.Messages, Sub(m) Assert.Equal("This feature is only available in the registered version.", m))
                End Sub)
     End Sub
+
+    ''' <summary>Shows a list filter's refusal to the unregistered copy, then treats the copy as registered.</summary>
+    Private Shared Sub Register()
+        Ui.Main.tlbFilterFileExt.PerformClick()
+        Assert.Equal({"This feature is only available in the registered version."}, Ui.Messages)
+        GlobalVariables.IsRegistered = True
+    End Sub
+
+    ''' <summary>Filters the list, keeping the given extensions.</summary>
+    Private Shared Sub FilterByExtension(ByVal ParamArray extensions As String())
+        Ui.AnswerForm(Of frmOption)(Sub(f)
+                                        For Each c As CheckBox In f.grpExt.Controls
+                                            c.Checked = extensions.Contains(c.Text)
+                                        Next
+                                        f.btnOK.PerformClick()
+                                    End Sub)
+        Ui.Main.tlbFilterFileExt.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub TheExtensionFilterKeepsExtensionsInCapitals()
+        Ui.Run(Sub()
+                   Dim dir As String = Ui.Folder("a.txt", "", "G.TXT", "", "c.docx", "", "H.DOCX", "")
+                   Ui.AddFiles(IO.Directory.GetFiles(dir).OrderBy(Function(f) f.ToLower).ToArray())
+                   Register()
+                   FilterByExtension(".txt")
+                   Assert.Equal({"a.txt", "G.TXT"}, Names(Ui.Main.lstFiles))
+                   FilterByExtension(".docx")
+                   Assert.Equal({"c.docx", "H.DOCX"}, Names(Ui.Main.lstFiles))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemovedFilesStayRemovedAfterAFilterAndARevert()
+        Ui.Run(Sub()
+                   Dim dir As String = Ui.Folder("a.txt", "", "b.txt", "", "c.txt", "", "d.txt", "", "e.txt", "")
+                   Ui.AddFiles(IO.Directory.GetFiles(dir).OrderBy(Function(f) f).ToArray())
+                   Ui.Main.lstFiles.Items(1).Selected = True
+                   Ui.Main.lstFiles.Items(3).Selected = True
+                   Ui.Main.tlbRemoveSelected.PerformClick()
+                   Ui.AddFiles(IO.Path.Combine(dir, "b.txt"))
+                   Register()
+                   FilterByExtension(".txt")
+                   Assert.Equal({"a.txt", "c.txt", "e.txt", "b.txt"}, Names(Ui.Main.lstFiles))
+                   Ui.Main.lstFiles.Items(0).Selected = True
+                   Ui.Main.tlbRemoveSelected.PerformClick()
+                   Ui.Main.tlbRevertList.PerformClick()
+                   Assert.Equal({"c.txt", "e.txt", "b.txt"}, Names(Ui.Main.lstFiles))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadingFilesPausesAndResumes()
+        Dim whilePaused As String = Nothing
+        Ui.Run(Sub()
+                   Dim dir As String = Ui.Folder("a.txt", "", "b.txt", "")
+                   Dim dialog As frmOption = AdvWordFindReplacePro6.My.MyProject.Forms.frmOption
+                   ' Pause is clicked as the dialog shows, before the loading reads its first file.
+                   Dim pause As EventHandler = Sub() If dialog.Visible AndAlso dialog.btnPause.Visible Then dialog.btnPause.PerformClick()
+                   AddHandler dialog.VisibleChanged, pause
+                   Ui.AnswerFileDialog(IO.Path.Combine(dir, "a.txt"), IO.Path.Combine(dir, "b.txt"))
+                   Ui.AnswerForm(Of frmOption)(Sub(f)
+                                                   whilePaused = f.btnPause.Text & ", files: " & Ui.Main.lstFiles.Items.Count
+                                                   f.btnPause.PerformClick()
+                                               End Sub)
+                   Ui.Main.tlbAddFiles.PerformClick()
+                   RemoveHandler dialog.VisibleChanged, pause
+                   Assert.Equal(2, Ui.Main.lstFiles.Items.Count)
+               End Sub)
+        Assert.Equal("Resume, files: 0", whilePaused)
+    End Sub
 End Class

@@ -19,9 +19,13 @@ Public Class RunTests
         Return dir
     End Function
 
+    ''' <summary>Whether the run's dialog offered Stop and Pause, as it closed.</summary>
+    Private Shared offered As Boolean()
+
     ''' <summary>Starts the run with the given target folder (Nothing writes the copies beside the sources).</summary>
     Private Shared Sub Start(ByVal target As String)
         Ui.AnswerForm(Of frmOption)(Sub(f)
+                                        AddHandler f.FormClosing, Sub() offered = {f.btnStop.Visible, f.btnPause.Visible}
                                         f.chkTargetFolder.Checked = target IsNot Nothing
                                         If target IsNot Nothing Then f.txtTargetFolder.Text = target
                                         f.chkOverWrite.Checked = False
@@ -42,6 +46,7 @@ Public Class RunTests
                    Assert.Equal("pear pie, cat food", IO.File.ReadAllText(IO.Path.Combine(target, "b_new.txt")))
                    Assert.All(Ui.Main.lstFinalFiles.Items.Cast(Of ListViewItem), Sub(i) Assert.StartsWith("Completed in", i.SubItems(1).Text))
                    Assert.True(Ui.Main.tlbOpenTarget.Enabled)
+                   Assert.Equal({True, False}, offered)
 
                    Ui.AnswerForm(Of frmLog)(Sub(f)
                                                 For Each item As ListViewItem In f.lstFilesLog.Items

@@ -172,6 +172,57 @@ Public Class WordListTests
     End Sub
 
     <Fact>
+    Public Sub EmptyFieldsOfASavedListLoadBackInPlace()
+        Ui.Run(Sub()
+                   Dim file As String = IO.Path.Combine(Ui.Folder(), "words.awfr")
+                   Dim dir As String = Ui.Folder("list.txt", "sun")
+                   Ui.AnswerForm(Of frmOption)(Sub(f) f.btnOK.PerformClick())
+                   Ui.AnswerFileDialog(IO.Path.Combine(dir, "list.txt"))
+                   Ui.Main.mnuImportWordsF.PerformClick()
+                   Ui.Main.chkRItalic.Checked = True
+                   Ui.AnswerMessage(0)
+                   Ui.Main.chkEmpty.Checked = True
+                   Ui.AddPair("tree", "")
+                   Ui.AnswerFileDialog(file)
+                   Ui.Main.mnuSaveWords.PerformClick()
+
+                   Ui.AnswerForm(Of frmOption)(Sub(f)
+                                                   f.chkAppendWords.Checked = False
+                                                   f.btnOK.PerformClick()
+                                               End Sub)
+                   Ui.AnswerFileDialog(file)
+                   Ui.Main.tlbImportWordsWithFormat.PerformClick()
+                   Ui.AnswerForm(Of frmOption)(Sub(f)
+                                                   f.chkAppendWords.Checked = True
+                                                   f.btnOK.PerformClick()
+                                               End Sub)
+                   Ui.AnswerFileDialog(file)
+                   Ui.Main.tlbImportWordsOnly.PerformClick()
+
+                   Assert.Equal({"sun", "tree", "sun", "tree"}, Column("FindText"))
+                   Assert.Equal({"", "", "", ""}, Column("ReplaceText"))
+                   Assert.Equal({False, True}, Column("Empty").Take(2).Select(Function(v) CBool(v)))
+                   Assert.True(Cell(1, "ReplaceText").Style.Font.Italic)
+                   Assert.Equal(9.0F, Cell(1, "ReplaceText").Style.Font.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveSelectedRemovesEachPickedRowOnly()
+        Ui.Run(Sub()
+                   For Each word As String In {"a", "b", "c", "d", "e"}
+                       Ui.AddPair(word, word)
+                   Next
+                   Ui.Main.lstFindReplace.ClearSelection()
+                   Ui.Main.lstFindReplace.Rows(1).Selected = True
+                   Cell(3, "FindText").Selected = True
+                   Cell(3, "ReplaceText").Selected = True
+                   Ui.Main.tlbRemoveSelWords.PerformClick()
+                   Assert.Equal({"a", "c", "e"}, Column("FindText"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePairsCanBeRemovedClearedAndUnformatted()
         Ui.Run(Sub()
                    Ui.Main.chkRItalic.Checked = True
