@@ -11,6 +11,22 @@ Public Class WordListTests
         Return Ui.Main.lstFindReplace.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(name).Value).ToArray()
     End Function
 
+    ''' <summary>Loads a saved list with its formatting in place of the list, then appends its words only.</summary>
+    Private Shared Sub LoadWithFormatThenAppendWordsOnly(ByVal file As String)
+        Ui.AnswerForm(Of frmOption)(Sub(f)
+                                        f.chkAppendWords.Checked = False
+                                        f.btnOK.PerformClick()
+                                    End Sub)
+        Ui.AnswerFileDialog(file)
+        Ui.Main.tlbImportWordsWithFormat.PerformClick()
+        Ui.AnswerForm(Of frmOption)(Sub(f)
+                                        f.chkAppendWords.Checked = True
+                                        f.btnOK.PerformClick()
+                                    End Sub)
+        Ui.AnswerFileDialog(file)
+        Ui.Main.tlbImportWordsOnly.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub AddingAPairKeepsItsTextsOptionsAndFormatting()
         Ui.Run(Sub()
@@ -148,19 +164,7 @@ Public Class WordListTests
                    Ui.AnswerFileDialog(file)
                    Ui.Main.mnuSaveWords.PerformClick()
                    Assert.Contains("cat|", IO.File.ReadAllText(file))
-
-                   Ui.AnswerForm(Of frmOption)(Sub(f)
-                                                   f.chkAppendWords.Checked = False
-                                                   f.btnOK.PerformClick()
-                                               End Sub)
-                   Ui.AnswerFileDialog(file)
-                   Ui.Main.tlbImportWordsWithFormat.PerformClick()
-                   Ui.AnswerForm(Of frmOption)(Sub(f)
-                                                   f.chkAppendWords.Checked = True
-                                                   f.btnOK.PerformClick()
-                                               End Sub)
-                   Ui.AnswerFileDialog(file)
-                   Ui.Main.tlbImportWordsOnly.PerformClick()
+                   LoadWithFormatThenAppendWordsOnly(file)
 
                    Assert.Equal({"cat", "cat"}, Column("FindText"))
                    Assert.Equal({"dog", "dog"}, Column("ReplaceText"))
@@ -185,19 +189,7 @@ Public Class WordListTests
                    Ui.AddPair("tree", "")
                    Ui.AnswerFileDialog(file)
                    Ui.Main.mnuSaveWords.PerformClick()
-
-                   Ui.AnswerForm(Of frmOption)(Sub(f)
-                                                   f.chkAppendWords.Checked = False
-                                                   f.btnOK.PerformClick()
-                                               End Sub)
-                   Ui.AnswerFileDialog(file)
-                   Ui.Main.tlbImportWordsWithFormat.PerformClick()
-                   Ui.AnswerForm(Of frmOption)(Sub(f)
-                                                   f.chkAppendWords.Checked = True
-                                                   f.btnOK.PerformClick()
-                                               End Sub)
-                   Ui.AnswerFileDialog(file)
-                   Ui.Main.tlbImportWordsOnly.PerformClick()
+                   LoadWithFormatThenAppendWordsOnly(file)
 
                    Assert.Equal({"sun", "tree", "sun", "tree"}, Column("FindText"))
                    Assert.Equal({"", "", "", ""}, Column("ReplaceText"))
