@@ -334,7 +334,9 @@ Partial Public Class frmMain
 
             With lstStatusLog
                 For Each row In .Rows
-                    row.Cells("Status").Value = lstAlertBox.Items(43)
+                    ' Set on the UI thread, as wordProcess sets it: this runs on My_BgWorker's thread
+                    ' while the UI thread paints the grid.
+                    Me.Invoke(New MethodInvoker(Sub() row.Cells("Status").Value = lstAlertBox.Items(43)))
 
                     ' The polling loop in startProcess shows this counter on pbWords.
                     wordCtr += 1
