@@ -3,10 +3,10 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Copies the font dialog's font into the given name, size and style controls, so one routine
-    ''' serves both the find and replace sides.
+    ''' serves both the find and replace sides. A cancelled dialog leaves them as they are.
     ''' </summary>
     Sub getFontDetails(fontName As ComboBox, fontSize As ComboBox, fontBold As CheckBox, fontItalic As CheckBox, fontUnderline As CheckBox, fontStrike As CheckBox)
-        FontDialog1.ShowDialog()
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         fontName.Text = FontDialog1.Font.Name
         ' Math.Round rounds halves to even: 10.5 becomes 10 and 11.5 becomes 12.
         fontSize.Text = Math.Round(CDbl(FontDialog1.Font.Size))
@@ -21,7 +21,7 @@ Partial Public Class frmMain
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub tlbFindColor_Click(sender As Object, e As EventArgs) Handles tlbFindColor.Click
         tabOptions.SelectedIndex = 1
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtFColor.SelectedColor = ColorDialog1.Color
     End Sub
 
@@ -123,13 +123,13 @@ Partial Public Class frmMain
         ' colour pickers that run after this one.
         ColorDialog1.SolidColorOnly = True
         ColorDialog1.AnyColor = False
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtRColor.SelectedColor = ColorDialog1.Color
     End Sub
 
     Private Sub tlbReplaceHighlight_Click(sender As Object, e As EventArgs) Handles tlbReplaceHighlight.Click
         tabOptions.SelectedIndex = 2
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         bckRColor.SelectedColor = ColorDialog1.Color
     End Sub
 

@@ -196,11 +196,11 @@ Partial Public Class frmMain
         rtfWordList.Text = ""
 
         SaveFileDialog1.Filter = "Find and Replace Pro(*.awfr)|*.awfr"
-        SaveFileDialog1.ShowDialog()
+        ' A cancelled dialog exports nothing, though it keeps the name of the last file saved.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         fileWordList = SaveFileDialog1.FileName
-        ' A cancelled dialog leaves FileName empty, so nothing is exported. Otherwise frmOption,
-        ' opened in "export" mode, drives the write.
+        ' Otherwise frmOption, opened in "export" mode, drives the write.
         If Not (fileWordList = "") Then
             panelFormat.Visible = False
             panelOption = "export"
@@ -315,7 +315,8 @@ Partial Public Class frmMain
 
     Sub importWords(ByVal progressLabel As Label, ByVal loadWithFormat As Boolean)
         stopProcess = False
-        Dim rowsAdded As Integer
+        ' Counts the rows already there, so a file that fails to load leaves them in place.
+        Dim rowsAdded As Integer = lstFindReplace.Rows.Count
         Try
             ' From here on, Escape is not mapped to a button on this form.
             Me.CancelButton = Nothing

@@ -123,6 +123,11 @@ Public Class Ui
                         End Function)
     End Sub
 
+    ''' <summary>Presses Cancel in the next dialog that is not a message box.</summary>
+    Public Shared Sub AnswerCancel()
+        answers.Enqueue(Function(f) If(IsMessageBox(f), Nothing, New Action(Sub() Buttons(f).First(Function(b) b.Text = "Cancel").PerformClick())))
+    End Sub
+
     ''' <summary>Picks the given folder in the next folder dialog (Nothing cancels it).</summary>
     Public Shared Sub AnswerFolderDialog(ByVal dialog As FolderBrowserDialog, ByVal path As String)
         answers.Enqueue(Function(f)

@@ -97,6 +97,14 @@ Public Class WordListTests
                    Ui.Main.chkFSup.Checked = True
                    Assert.False(Ui.Main.chkFSub.Checked)
                    Ui.Main.cmbFontNameFind.Text = "Arial"
+                   Ui.Main.txtFColor.SelectedColor = Color.Red
+                   ' A cancelled font or colour dialog leaves the format as it was.
+                   Ui.AnswerCancel()
+                   Ui.Main.tlbFindFont.PerformClick()
+                   Ui.AnswerCancel()
+                   Ui.Main.tlbFindColor.PerformClick()
+                   Assert.Equal("Arial", Ui.Main.cmbFontNameFind.Text)
+                   Assert.Equal(Color.Red, Ui.Main.txtFColor.SelectedColor)
                    Ui.Main.tabOptions.SelectedIndex = 1
                    Ui.AnswerMessage(0)
                    Ui.Main.RemoveFindFormattingToolStripMenuItem.PerformClick()
@@ -172,6 +180,17 @@ Public Class WordListTests
                    Assert.Equal(Color.Red.ToArgb, Cell(0, "ReplaceText").Style.ForeColor.ToArgb)
                    Assert.False(Cell(1, "ReplaceText").Style.Font.Bold)
                    Assert.Equal(Color.Black, Cell(1, "ReplaceText").Style.ForeColor)
+
+                   ' A second save that is cancelled leaves the first file as it was.
+                   Dim saved As String = IO.File.ReadAllText(file)
+                   Ui.AnswerCancel()
+                   Ui.Main.mnuSaveWords.PerformClick()
+                   Assert.Equal(saved, IO.File.ReadAllText(file))
+                   ' A file that can't be read leaves the list as it was.
+                   Using IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+                       LoadWithFormatThenAppendWordsOnly(file)
+                   End Using
+                   Assert.Equal({"cat", "cat"}, Column("FindText"))
                End Sub)
     End Sub
 
