@@ -49,6 +49,7 @@ Partial Public Class frmMain
                     tlbFinalStep.Text = TabPage6.Text
                 Case "de"
                     tlbLanguage.Image = My.Resources.german
+                    tlbPrev.Text = TabPage1.Text
                     tlbFinalStep.Text = TabPage6.Text
                 Case "pt"
                     tlbLanguage.Image = My.Resources.portugese

@@ -315,7 +315,7 @@ Partial Public Class frmMain
                             Exit For
                         End If
                         counti += 1
-                        lblTotalWord.Text = lstAlertBox.Items(30) & counti
+                        lblTotalWord.Text = lstAlertBox.Items(58) & counti
 
                         ' The word goes into either the find or the replace column, and the other
                         ' column is left empty.

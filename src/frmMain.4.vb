@@ -275,11 +275,11 @@ Partial Public Class frmMain
             End If
 
             ' Other extensions keep 0 (wdFormatDocument).
-            If sFileExt = ".docx" Then
+            If LCase(sFileExt) = ".docx" Then
                 finFormat = 12 'wdFormatXMLDocument
-            ElseIf sFileExt = ".docm" Then
+            ElseIf LCase(sFileExt) = ".docm" Then
                 finFormat = 13 'wdFormatXMLDocumentMacroEnabled
-            ElseIf sFileExt = ".txt" Then
+            ElseIf LCase(sFileExt) = ".txt" Then
                 finFormat = 2 'wdFormatText
             End If
 

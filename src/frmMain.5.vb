@@ -645,7 +645,7 @@ Partial Public Class frmMain
         End If
 
         If Me.lstFiles.SelectedItems.Count = 0 Then
-            MessageBoxPatcher.PatchMsgBox(New String() {lstAlertBox.Items(64), lstAlertBox.Items(65)})
+            MessageBoxPatcher.PatchMsgBox(New String() {lstAlertBox.Items(67)})
             MsgBox(Me.lstAlertBox.Items(53), MsgBoxStyle.Exclamation, Me.lstAlertBox.Items(61))
             Exit Sub
         End If

@@ -484,6 +484,9 @@ Partial Public Class frmMain
                            Exit For
                         End If
                      Next
+                     If stopProcess Then
+                        Exit For
+                     End If
                   End If
                Else
                   ' In this branch customText is not used, and any digit in the name excludes the

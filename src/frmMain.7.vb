@@ -192,6 +192,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub tlbReplaceAdvanceMenu_DropDownOpening(sender As Object, e As EventArgs) Handles tlbReplaceAdvanceMenu.DropDownOpening
+        tlbReplaceNormal.Checked = chkNormalText.Checked
         tlbReplaceAllCaps.Checked = chkRAll.Checked
         tlbReplaceSmallCaps.Checked = chkRSmall.Checked
         tlbReplaceDoublestrike.Checked = chkRDblStr.Checked

@@ -362,7 +362,7 @@ Partial Public Class frmMain
                 End If
 
                 Dim itmLoadedWords As String
-                Dim totalFiles = arrLoadedWords.Length
+                Dim totalFiles = lstFindReplace.RowCount
                 frmOption.pbFiles.Maximum = lstFindReplace.RowCount
                 For Each itmLoadedWords In arrLoadedWords
 

@@ -446,6 +446,7 @@ Partial Public Class frmMain
                 MsgBox(lstAlertBox.Items(3), MsgBoxStyle.Exclamation, lstAlertBox.Items(63))
                 tabMain.SelectedIndex = 0
                 StartFindReplaceToolStripMenuItem.Enabled = False
+                Return
             End If
         End If
         StartFindReplaceToolStripMenuItem.Enabled = True
