@@ -3,9 +3,9 @@
 ''' flags, counters and times, and the Word object in use.
 ''' </summary>
 Public Module GlobalVariables
-    Public Delegate Sub UpdateStatusBarTo(ByVal des_ctrl As Object, ByVal temp As Object, ByVal i As Integer, ByVal command As String)
-    Public Delegate Sub AddItemsTo(ByVal des_ctrl As Object, ByVal des_ctrl1 As Object, ByVal i As Integer, ByVal Filename As String, ByVal FilePath As String)
-    Public Delegate Sub SetControlText(ByVal iControl As Object, ByVal temp As Object, ByVal [text] As String)
+    Public Delegate Sub UpdateStatusBarTo(ByVal invokeControl As Object, ByVal target As Object, ByVal value As Integer, ByVal command As String)
+    Public Delegate Sub AddItemsTo(ByVal firstList As Object, ByVal secondList As Object, ByVal imageIndex As Integer, ByVal Filename As String, ByVal FilePath As String)
+    Public Delegate Sub SetControlText(ByVal invokeControl As Object, ByVal target As Object, ByVal [text] As String)
 
     ' The settings live under Software\super_category\ProductRegistryKey.
     Public super_category As String = "AdvWordFindReplace"
@@ -27,7 +27,7 @@ Public Module GlobalVariables
     Public logArray(0, 0) As String
     Public pathNew As String = ""
     Public currentFile As String = ""
-    Public suffiX As String = ""
+    Public suffix As String = ""
     Public timeStamp As String = ""
     Public fileCtr As Integer
     Public timeStart As Date

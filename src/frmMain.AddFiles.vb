@@ -66,56 +66,53 @@ Partial Public Class frmMain
         txtFindWord.Focus()
     End Sub
 
-    Private Sub UpdateStatusBar(ByVal des_ctrl As Object, ByVal temp As Object, ByVal i As Integer, ByVal command As String)
+    Private Sub UpdateStatusBar(ByVal invokeControl As Object, ByVal target As Object, ByVal value As Integer, ByVal command As String)
         ' Callers may run on a worker thread. Invoke re-runs this method on the UI thread. The
-        ' check is made on des_ctrl, so temp must belong to the same thread.
-        If des_ctrl.InvokeRequired Then
-            Dim message As New UpdateStatusBarTo(AddressOf UpdateStatusBar)
-            Me.Invoke(message, des_ctrl, temp, i, command)
+        ' check is made on invokeControl, so target must belong to the same thread.
+        If invokeControl.InvokeRequired Then
+            Me.Invoke(New UpdateStatusBarTo(AddressOf UpdateStatusBar), invokeControl, target, value, command)
         Else
             Select Case command
                 Case "Value"
-                    temp.Value = i
+                    target.Value = value
                 Case "Visible"
                     ' The Integer is bound late to a Boolean property: zero gives False, any other
                     ' value gives True.
-                    temp.Visible = i
+                    target.Visible = value
                 Case "Maximum"
-                    temp.Maximum = i
+                    target.Maximum = value
             End Select
         End If
     End Sub
 
-    Private Sub AddItems(ByVal des_ctrl As Object, ByVal des_ctrl1 As Object, ByVal i As Integer, ByVal Filename As String, ByVal FilePath As String)
-        If des_ctrl.InvokeRequired Then
-            Dim message As New AddItemsTo(AddressOf AddItems)
-            Me.Invoke(message, des_ctrl, des_ctrl1, i, Filename, FilePath)
+    Private Sub AddItems(ByVal firstList As Object, ByVal secondList As Object, ByVal imageIndex As Integer, ByVal Filename As String, ByVal FilePath As String)
+        If firstList.InvokeRequired Then
+            Me.Invoke(New AddItemsTo(AddressOf AddItems), firstList, secondList, imageIndex, Filename, FilePath)
         Else
             ' The full path is the item key, so a file picked twice is added once. Both lists get
             ' a row only when lstFiles lacks the key.
-            If des_ctrl.Items.ContainsKey(FilePath) = False Then
-                des_ctrl.Items.Add(FilePath, Filename, i)
+            If firstList.Items.ContainsKey(FilePath) = False Then
+                firstList.Items.Add(FilePath, Filename, imageIndex)
                 ' The path plus three empty subitems fill the later columns of each row.
-                des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add(FilePath)
-                des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add("")
-                des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add("")
-                des_ctrl.items(des_ctrl.Items.Count - 1).subitems.add("")
-                des_ctrl1.Items.Add(FilePath, Filename, i)
-                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add(FilePath)
-                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
-                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
-                des_ctrl1.items(des_ctrl1.Items.Count - 1).subitems.add("")
+                firstList.items(firstList.Items.Count - 1).subitems.add(FilePath)
+                firstList.items(firstList.Items.Count - 1).subitems.add("")
+                firstList.items(firstList.Items.Count - 1).subitems.add("")
+                firstList.items(firstList.Items.Count - 1).subitems.add("")
+                secondList.Items.Add(FilePath, Filename, imageIndex)
+                secondList.items(secondList.Items.Count - 1).subitems.add(FilePath)
+                secondList.items(secondList.Items.Count - 1).subitems.add("")
+                secondList.items(secondList.Items.Count - 1).subitems.add("")
+                secondList.items(secondList.Items.Count - 1).subitems.add("")
             End If
         End If
     End Sub
 
-    Private Sub SetText(ByVal iControl As Object, ByVal temp As Object, ByVal [text] As String)
+    Private Sub SetText(ByVal invokeControl As Object, ByVal target As Object, ByVal [text] As String)
 
-        If iControl.InvokeRequired Then
-            Dim message As New SetControlText(AddressOf SetText)
-            Me.Invoke(message, iControl, temp, [text])
+        If invokeControl.InvokeRequired Then
+            Me.Invoke(New SetControlText(AddressOf SetText), invokeControl, target, [text])
         Else
-            temp.text = [text]
+            target.text = [text]
         End If
 
     End Sub
@@ -173,8 +170,8 @@ Partial Public Class frmMain
         ' batch.
         On Error Resume Next
         stopProcess = False
-        Dim i As Integer, j As Integer
-        Dim pg As Integer = strFileNames.Length - 1
+        Dim i As Integer
+        Dim lastIndex As Integer = strFileNames.Length - 1
         If IsRegistered = False Then
             If lstFiles.Items.Count >= 5 Then
                 MessageBoxPatcher.PatchMsgBox(lstAlertBox.Items.Item(67).ToString)
@@ -184,15 +181,12 @@ Partial Public Class frmMain
             End If
         End If
         Application.DoEvents()
-        Dim filename As String
+        Dim namePrefix As String
         Dim extension As String
-        Dim kount As Object
-        kount = 0
-        kount = lstFiles.Items.Count
         ' Maximum is the number of picked files and Value is i + 1, so three files give 1, 2, 3
         ' and the bar ends full.
-        UpdateStatusBar(lstFiles, statusBar, pg + 1, "Maximum")
-        For i = 0 To pg
+        UpdateStatusBar(lstFiles, statusBar, lastIndex + 1, "Maximum")
+        For i = 0 To lastIndex
             If IsRegistered = False Then
                 ' The count is checked again for every file, so one batch can't push the list past
                 ' five. Skipped or duplicate files don't add to the count.
@@ -209,15 +203,14 @@ Partial Public Class frmMain
                 pause = True
             Loop
             Application.DoEvents()
-            j = i + 1
-            Dim strFileName As String = strFileNames.GetValue(i)
+            Dim strFileName As String = strFileNames(i)
             Dim fileNameOnly As String = Path.GetFileName(strFileName)
             ' The path is cut to 110 characters for the status label.
             SetText(lstFiles, lblStatus, lstAlertBox.Items.Item(32).ToString & Mid(strFileName, 1, 110))
-            UpdateStatusBar(lstFiles, statusBar, j, "Value")
-            filename = Mid(fileNameOnly, 1, 2)
+            UpdateStatusBar(lstFiles, statusBar, i + 1, "Value")
+            namePrefix = Mid(fileNameOnly, 1, 2)
             ' Word's temporary owner files begin with "~$" and are never listed.
-            If filename <> "~$" Then
+            If namePrefix <> "~$" Then
                 ' The extension is cut to its first three characters, dot included, so ".docx",
                 ' ".docm" and ".doc" all become ".do". Any other extension starting with ".do",
                 ' ".rt" or ".tx" also passes.
@@ -226,7 +219,6 @@ Partial Public Class frmMain
                     Case ".do", ".rt", ".tx"
                         AddItems(lstFiles, lstOriginalBackup, 0, fileNameOnly, strFileName)
                 End Select
-                kount += 1
             End If
         Next
     End Sub

@@ -220,7 +220,7 @@ Partial Class frmMain
         Me.mnuAWF = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHF = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mmnuFRO = New System.Windows.Forms.ToolStripSplitButton()
+        Me.mnuFRO = New System.Windows.Forms.ToolStripSplitButton()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuMD = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHAF = New System.Windows.Forms.ToolStripMenuItem()
@@ -2051,7 +2051,7 @@ Partial Class frmMain
         '
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.None
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFO, Me.ToolStripSeparator1, Me.mmnuFRO})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFO, Me.ToolStripSeparator1, Me.mnuFRO})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 75)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(358, 25)
@@ -2111,12 +2111,12 @@ Partial Class frmMain
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
         '
-        'mmnuFRO
+        'mnuFRO
         '
-        Me.mmnuFRO.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.mnuNormalText})
-        Me.mmnuFRO.Name = "mmnuFRO"
-        Me.mmnuFRO.Size = New System.Drawing.Size(110, 22)
-        Me.mmnuFRO.Text = "More Options"
+        Me.mnuFRO.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.mnuNormalText})
+        Me.mnuFRO.Name = "mnuFRO"
+        Me.mnuFRO.Size = New System.Drawing.Size(110, 22)
+        Me.mnuFRO.Text = "More Options"
         '
         'ToolStripMenuItem1
         '
@@ -3514,7 +3514,7 @@ Partial Class frmMain
     Friend WithEvents mnuHF As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSLE As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents mmnuFRO As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnuFRO As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuMD As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHAF As System.Windows.Forms.ToolStripMenuItem

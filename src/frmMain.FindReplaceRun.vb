@@ -12,11 +12,10 @@ Partial Public Class frmMain
     Inherits Form
 
     ''' <summary>
-    ''' The key name is compared as a string, so only the Delete key matches, with or without
-    ''' modifier keys.
+    ''' Only the Delete key matches, with or without modifier keys.
     ''' </summary>
-    Private Sub lstFiles_KeyDown1(sender As Object, e As KeyEventArgs) Handles lstFiles.KeyDown
-        If e.KeyCode.ToString = "Delete" Then
+    Private Sub lstFiles_KeyDown(sender As Object, e As KeyEventArgs) Handles lstFiles.KeyDown
+        If e.KeyCode = Keys.Delete Then
             panelOption = "removingFiles"
             frmOption.Text = lstAlertBox.Items(47)
             ' ShowDialog is modal, so the status text below is set only after the dialog has
@@ -28,7 +27,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub lstFiles_MouseDoubleClick1(sender As Object, e As MouseEventArgs) Handles lstFiles.MouseDoubleClick
+    Private Sub lstFiles_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lstFiles.MouseDoubleClick
         Try
             ' Opens the path in sub-item 1 with its associated program. With no selection,
             ' SelectedIndices(0) throws and the error is ignored.
@@ -79,7 +78,7 @@ Partial Public Class frmMain
             Item.ForeColor = AliceBlue
             FileToProcess = Item.Name
             ' Keeps the first three characters, dot included: ".docx" gives ".do".
-            FileExtenstion = Mid(Path.GetExtension(FileToProcess), 1, 3).ToLower
+            FileExtension = Mid(Path.GetExtension(FileToProcess), 1, 3).ToLower
 
             _currentListViewItem = Item
 
@@ -175,13 +174,12 @@ Partial Public Class frmMain
     End Property
 
     Private Sub fileOpenProcess()
-        Dim Path As String
+        Dim outputFolder As String
         Dim sFName As String
         Dim sFileExt As String
         Dim sFNameFinal As String
-        Dim xVar As Long
+        Dim copyNumber As Long
         Dim finFormat As Integer
-        Dim x As Object
 
         ' The source path is kept so the code can later tell whether the output path differs from
         ' it.
@@ -246,12 +244,12 @@ Partial Public Class frmMain
             oWord.ActiveDocument.ShowSpellingErrors = False
 
             If frmOption.chkTargetFolder.Checked = False Then
-                Path = System.IO.Path.GetDirectoryName(FileToProcess) & "\"
+                outputFolder = System.IO.Path.GetDirectoryName(FileToProcess) & "\"
                 sFName = System.IO.Path.GetFileName(FileToProcess)
                 sFileExt = System.IO.Path.GetExtension(FileToProcess)
                 ' "C:\a\report.docx" with suffix "_new" gives "C:\a\report_new.docx".
-                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX
-                FileToProcess = Path & sFNameFinal & sFileExt
+                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffix
+                FileToProcess = outputFolder & sFNameFinal & sFileExt
 
                 mnuOpenTarget.Enabled = False
                 tlbOpenTarget.Enabled = False
@@ -259,18 +257,18 @@ Partial Public Class frmMain
                 If frmOption.sameFolder = True Then
                     pathNew = System.IO.Path.GetDirectoryName(FileToProcess)
                 End If
-                Path = pathNew & "\"
+                outputFolder = pathNew & "\"
                 sFName = System.IO.Path.GetFileName(FileToProcess)
                 sFileExt = System.IO.Path.GetExtension(FileToProcess)
-                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX
-                FileToProcess = Path & sFNameFinal & sFileExt
+                sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffix
+                FileToProcess = outputFolder & sFNameFinal & sFileExt
 
                 ' Adds a counter until the name is free: report_new_1.docx, then
                 ' report_new_2.docx.
                 Do While System.IO.File.Exists(FileToProcess)
-                    xVar += 1
-                    sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffiX & "_" & xVar
-                    FileToProcess = Path & sFNameFinal & sFileExt
+                    copyNumber += 1
+                    sFNameFinal = Mid(sFName, 1, Len(sFName) - Len(sFileExt)) & suffix & "_" & copyNumber
+                    FileToProcess = outputFolder & sFNameFinal & sFileExt
                 Loop
             End If
 
@@ -288,7 +286,7 @@ Partial Public Class frmMain
 
                 ' With an empty suffix no SaveAs happens, so the later Save writes to the opened
                 ' file itself.
-                If suffiX <> "" Then
+                If suffix <> "" Then
                     Try
                         ' SaveAs comes before any replacement, so the edits and the later Save go
                         ' to the copy and the source stays unchanged.
@@ -300,9 +298,8 @@ Partial Public Class frmMain
                         ' Retries with the folder set as Word's current directory and only the
                         ' bare file name.
                         oWord.ChangeFileOpenDirectory(System.IO.Path.GetDirectoryName(FileToProcess))
-                        x = System.IO.Path.GetFileName(FileToProcess)
 
-                        oWord.ActiveDocument.SaveAs(FileName:=x, FileFormat:=finFormat, LockComments:=False, Password:="", AddToRecentFiles:=False, _
+                        oWord.ActiveDocument.SaveAs(FileName:=System.IO.Path.GetFileName(FileToProcess), FileFormat:=finFormat, LockComments:=False, Password:="", AddToRecentFiles:=False, _
                                      WritePassword:="", ReadOnlyRecommended:=False, EmbedTrueTypeFonts:=False, _
                                      SaveNativePictureFormat:=False, SaveFormsData:=False, SaveAsAOCELetter:=False)
                     End Try

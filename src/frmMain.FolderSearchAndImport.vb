@@ -5,14 +5,14 @@ Imports Newtonsoft.Json
 Partial Public Class frmMain
     Inherits Form
 
-    Public Sub loadAndSearchFiles(ByVal progressLabel As Label, ByVal lblSelDir As String, ByVal optAll As Boolean)
+    Public Sub loadAndSearchFiles(ByVal progressLabel As Label, ByVal folderPath As String, ByVal optAll As Boolean)
         ' The status is set and painted before the possibly long folder scan begins.
         lblStatus.Text = lstAlertBox.Items(33).ToString
         Application.DoEvents()
         ' This clears any earlier cancel so the new search is not stopped at once.
         stopProcess = False
 
-        If IO.Directory.Exists(lblSelDir) Then
+        If IO.Directory.Exists(folderPath) Then
             'get search filter from option form
             Dim fltr As String = frmOption.Tag.ToString
             ' With no filter chosen, only *.doc files are collected.
@@ -26,14 +26,14 @@ Partial Public Class frmMain
 
                 'create counter vars
                 Dim counter As Integer = 0
-                ' lengthold always equals dirs.Count, so the loop below is a breadth-first walk
+                ' dirCount always equals dirs.Count, so the loop below is a breadth-first walk
                 ' that visits each folder once, root first. For example, a root with two
-                ' sub-folders gives lengthold 3 and visits indices 0, 1 and 2 before any
+                ' sub-folders gives dirCount 3 and visits indices 0, 1 and 2 before any
                 ' grandchildren.
-                Dim lengthold As Integer = 0
+                Dim dirCount As Integer = 0
                 'add Search Folder to list
-                dirs.Add(lblSelDir)
-                lengthold = 1
+                dirs.Add(folderPath)
+                dirCount = 1
 
                 'loop thru directory/sub-directory table
                 Do
@@ -81,7 +81,7 @@ Partial Public Class frmMain
                         'check for results
                         If strFileNames.Length > 0 Then
                             'increase table length by number of results (the new table start at counter index)
-                            lengthold += strFileNames.Length
+                            dirCount += strFileNames.Length
                             'add sub-directory to folder tables
                             dirs.AddRange(strFileNames)
                         End If
@@ -91,10 +91,10 @@ Partial Public Class frmMain
                     End Try
                     'exit if Cancel button hit
                     If stopProcess Then Exit Do
-                    'test if counter is under length old (we dont want counter to run too far ahead
-                Loop While counter < lengthold
+                    'test if counter is under dirCount (we dont want counter to run too far ahead
+                Loop While counter < dirCount
             Else
-                strFileNames = GetAllFiles.CustomDirectory.GetFiles(lblSelDir, fltr.Replace(",", ";"),
+                strFileNames = GetAllFiles.CustomDirectory.GetFiles(folderPath, fltr.Replace(",", ";"),
                                                         CType(OptionSearch, GetAllFiles.CustomDirectory.DirectoryOption))
                 If strFileNames.Length > 0 Then
                     BackgroundWorker1.RunWorkerAsync()
@@ -136,7 +136,7 @@ Partial Public Class frmMain
             If stopProcess = True Then
                 Exit For
             End If
-            progressLabel.Text = lstAlertBox.Items(46).ToString & vbCrLf & itm.Text.ToString
+            progressLabel.Text = lstAlertBox.Items(46).ToString & vbCrLf & itm.Text
             itm.Remove()
             ' The backup goes too, so a filter or Revert does not bring the file back.
             lstOriginalBackup.Items.RemoveByKey(itm.Name)
@@ -201,7 +201,7 @@ Partial Public Class frmMain
         CancelButton = Nothing
     End Sub
     Public Sub addImportWordsList(ByVal progressLabel As Label)
-        Dim counti As Integer
+        Dim readCount As Integer
         Try
             stopProcess = False
             If frmOption.optfindnreplacelist.Checked Then
@@ -215,8 +215,7 @@ Partial Public Class frmMain
             OpenFileDialog1.FileName = Nothing
             OpenFileDialog1.ShowDialog()
             lblStatus.Text = lstAlertBox.Items(33).ToString
-            Dim strFileN As String = ""
-            strFileN = OpenFileDialog1.FileName
+            Dim strFileN As String = OpenFileDialog1.FileName
 
             If strFileN <> "" And IO.File.Exists(strFileN) Then
                 frmOption.Text = lstAlertBox.Items(30).ToString
@@ -241,43 +240,43 @@ Partial Public Class frmMain
                 If frmOption.optfindnreplacelist.Checked Then
                     ' Late binding through Object needs a local Excel install, but no interop
                     ' reference.
-                    Dim word As Object = CreateObject("Excel.Application")
+                    Dim excelApp As Object = CreateObject("Excel.Application")
                     Dim xlsdoc As Object
-                    xlsdoc = word.Workbooks.Open(Filename:=strFileN)
+                    xlsdoc = excelApp.Workbooks.Open(Filename:=strFileN)
                     Dim xlssheet As Object
                     ' UsedRange limits the row count to the populated area. Rows and cells are
-                    ' 1-based, as countIn is.
+                    ' 1-based, as row is.
                     xlssheet = xlsdoc.ActiveSheet.UsedRange
-                    Dim i As Object
-                    i = xlssheet.Rows.Count
+                    Dim rowCount As Object
+                    rowCount = xlssheet.Rows.Count
 
-                    ' counti never passes the row count inside the loop, so Value stays within
+                    ' readCount never passes the row count inside the loop, so Value stays within
                     ' Maximum.
-                    frmOption.pbFiles.Maximum = i
-                    Dim countIn As Long
-                    For countIn = 1 To xlssheet.Rows.Count
+                    frmOption.pbFiles.Maximum = rowCount
+                    Dim row As Long
+                    For row = 1 To xlssheet.Rows.Count
                         If stopProcess = True Then
-                            lstFindReplace.RowCount = counti
+                            lstFindReplace.RowCount = readCount
                             Exit For
                         End If
-                        counti += 1
-                        lblTotalWord.Text = lstAlertBox.Items(58).ToString & counti
+                        readCount += 1
+                        lblTotalWord.Text = lstAlertBox.Items(58).ToString & readCount
                         Try
                             ' Rows with an empty first column add no grid row, but they still
                             ' count towards progress. Any error on a row is swallowed so one bad
                             ' cell does not stop the import.
-                            If xlssheet.Cells(countIn, 1).Value <> "" Then
+                            If xlssheet.Cells(row, 1).Value <> "" Then
                                 lstFindReplace.Rows.Add(1)
-                                addWordToGrid(lstFindReplace.Rows.Count - 1, xlssheet.Cells(countIn,
+                                addWordToGrid(lstFindReplace.Rows.Count - 1, xlssheet.Cells(row,
                                                                                             1).Value,
-                                              xlssheet.Cells(countIn, 2).Value, False)
+                                              xlssheet.Cells(row, 2).Value, False)
                             End If
                         Catch ex As Exception
                         End Try
-                        progressLabel.Text = lstAlertBox.Items(30) & counti & " / " & i
-                        frmOption.pbFiles.Value = counti
-                        ' For example, counti 50 of i 200 shows 25 %.
-                        frmOption.lblProgress.Text = Math.Round((counti * 100) / i) & " %"
+                        progressLabel.Text = lstAlertBox.Items(30) & readCount & " / " & rowCount
+                        frmOption.pbFiles.Value = readCount
+                        ' For example, readCount 50 of rowCount 200 shows 25 %.
+                        frmOption.lblProgress.Text = Math.Round((readCount * 100) / rowCount) & " %"
                         Application.DoEvents()
                     Next
                     ' Excel is shut down in order: drop the range, close the workbook without
@@ -285,9 +284,9 @@ Partial Public Class frmMain
                     xlssheet = Nothing
                     xlsdoc.Close(False)
                     xlsdoc = Nothing
-                    word.Quit()
-                    If System.Runtime.InteropServices.Marshal.IsComObject(word) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(word)
-                    word = Nothing
+                    excelApp.Quit()
+                    If System.Runtime.InteropServices.Marshal.IsComObject(excelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                    excelApp = Nothing
 
                     ' Collecting and waiting for finalizers releases any remaining COM references,
                     ' so the Excel process can exit.
@@ -300,8 +299,8 @@ Partial Public Class frmMain
                     Dim words() As String = wordsList.Split(New Char() {",", vbCrLf, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
                     ' An empty file gives zero words, so the loop never runs and the percentage is
                     ' never divided by zero.
-                    Dim i As Object = words.Length
-                    frmOption.pbFiles.Maximum = i
+                    Dim wordCount As Object = words.Length
+                    frmOption.pbFiles.Maximum = wordCount
                     Dim word As String
 
                     ' The rows are created up front so every index from 0 to words.Length - 1
@@ -311,22 +310,22 @@ Partial Public Class frmMain
 
                     For Each word In words
                         If stopProcess = True Then
-                            lstFindReplace.RowCount = counti
+                            lstFindReplace.RowCount = readCount
                             Exit For
                         End If
-                        counti += 1
-                        lblTotalWord.Text = lstAlertBox.Items(58) & counti
+                        readCount += 1
+                        lblTotalWord.Text = lstAlertBox.Items(58) & readCount
 
                         ' The word goes into either the find or the replace column, and the other
                         ' column is left empty.
                         If frmOption.optFindList.Checked Then
-                            addWordToGrid(counti - 1, word, "", True)
+                            addWordToGrid(readCount - 1, word, "", True)
                         Else
-                            addWordToGrid(counti - 1, "", word, True)
+                            addWordToGrid(readCount - 1, "", word, True)
                         End If
-                        progressLabel.Text = lstAlertBox.Items(30) & counti & " / " & i
-                        frmOption.pbFiles.Value = counti
-                        frmOption.lblProgress.Text = Math.Round((counti * 100) / i) & " %"
+                        progressLabel.Text = lstAlertBox.Items(30) & readCount & " / " & wordCount
+                        frmOption.pbFiles.Value = readCount
+                        frmOption.lblProgress.Text = Math.Round((readCount * 100) / wordCount) & " %"
                         Application.DoEvents()
                     Next
                 End If

@@ -30,59 +30,49 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub tlbFindAllCaps_Click(sender As Object, e As EventArgs) Handles tlbFindAllCaps.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFAll)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFAll)
     End Sub
-    Sub chkFormat(oChkBox As ToolStripMenuItem, chkBoxToCheck As CheckBox)
+    Sub chkFormat(menuItem As ToolStripMenuItem, chkBoxToCheck As CheckBox)
         Try
-            chkBoxToCheck.Checked = oChkBox.Checked
+            chkBoxToCheck.Checked = menuItem.Checked
         Catch ex As Exception
 
         End Try
     End Sub
     Private Sub tlbFindSmallCaps_Click(sender As Object, e As EventArgs) Handles tlbFindSmallCaps.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFSmall)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFSmall)
     End Sub
 
     Private Sub tlbFindSuperscript_Click(sender As Object, e As EventArgs) Handles tlbFindSuperscript.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFSup)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFSup)
     End Sub
 
     Private Sub tlbFindSubscript_Click(sender As Object, e As EventArgs) Handles tlbFindSubscript.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFSub)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFSub)
     End Sub
 
     Private Sub tlbFindDoublestrike_Click(sender As Object, e As EventArgs) Handles tlbFindDoublestrike.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFDblStr)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFDblStr)
     End Sub
 
     Private Sub tlbFindShadow_Click(sender As Object, e As EventArgs) Handles tlbFindShadow.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFShadow)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFShadow)
     End Sub
 
     Private Sub tlbFindOutline_Click(sender As Object, e As EventArgs) Handles tlbFindOutline.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFOutline)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFOutline)
     End Sub
 
     Private Sub tlbFindEmboss_Click(sender As Object, e As EventArgs) Handles tlbFindEmboss.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFEmboss)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFEmboss)
     End Sub
 
     Private Sub tlbFindEngrave_Click(sender As Object, e As EventArgs) Handles tlbFindEngrave.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFEngrave)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFEngrave)
     End Sub
 
     Private Sub tlbFindHidden_Click(sender As Object, e As EventArgs) Handles tlbFindHidden.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkFHidden)
+        chkFormat(CType(sender, ToolStripMenuItem), chkFHidden)
     End Sub
 
     Private Sub tlbFindFormat_Click(sender As Object, e As EventArgs) Handles tlbFindFormat.Click
@@ -134,57 +124,46 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub tlbReplaceAllCaps_Click(sender As Object, e As EventArgs) Handles tlbReplaceAllCaps.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRAll)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRAll)
     End Sub
 
     Private Sub tlbReplaceSmallCaps_Click(sender As Object, e As EventArgs) Handles tlbReplaceSmallCaps.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRSmall)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRSmall)
     End Sub
 
     Private Sub tlbReplaceSuperscript_Click(sender As Object, e As EventArgs) Handles tlbReplaceSuperscript.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRSup)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRSup)
     End Sub
 
     Private Sub tlbReplaceSubscript_Click(sender As Object, e As EventArgs) Handles tlbReplaceSubscript.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRSub)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRSub)
     End Sub
 
     Private Sub tlbReplaceDoublestrike_Click(sender As Object, e As EventArgs) Handles tlbReplaceDoublestrike.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRDblStr)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRDblStr)
     End Sub
 
 
     Private Sub tlbReplaceShadow_Click(sender As Object, e As EventArgs) Handles tlbReplaceShadow.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRShadow)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRShadow)
     End Sub
 
     Private Sub tlbReplaceOutline_Click(sender As Object, e As EventArgs) Handles tlbReplaceOutline.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkROutline)
+        chkFormat(CType(sender, ToolStripMenuItem), chkROutline)
     End Sub
 
     Private Sub tlbReplaceEmboss_Click(sender As Object, e As EventArgs) Handles tlbReplaceEmboss.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkREmboss)
+        chkFormat(CType(sender, ToolStripMenuItem), chkREmboss)
     End Sub
 
     Private Sub tlbReplaceEngrave_Click(sender As Object, e As EventArgs) Handles tlbReplaceEngrave.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkREngrave)
+        chkFormat(CType(sender, ToolStripMenuItem), chkREngrave)
     End Sub
     Private Sub tlbReplaceHidden_Click(sender As Object, e As EventArgs) Handles tlbReplaceHidden.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkRHidden)
+        chkFormat(CType(sender, ToolStripMenuItem), chkRHidden)
     End Sub
     Private Sub tlbReplaceNormal_Click(sender As Object, e As EventArgs) Handles tlbReplaceNormal.Click
-        Dim oCtrl = CType(sender, ToolStripMenuItem)
-        chkFormat(oCtrl, chkNormalText)
+        chkFormat(CType(sender, ToolStripMenuItem), chkNormalText)
     End Sub
 
     Private Sub tlbReplaceFormat_Click(sender As Object, e As EventArgs) Handles tlbReplaceFormat.Click
@@ -238,7 +217,7 @@ Partial Public Class frmMain
     Sub showPanelFormat()
         On Error Resume Next
         RemoveSelected = True
-        Dim tst As Integer
+        Dim panelLeft As Integer
         If lstFindReplace.Rows.Count = 0 Then
             panelFormat.Visible = False
             Exit Sub
@@ -259,17 +238,17 @@ Partial Public Class frmMain
                 ' For the find column the panel's left edge is set to that column's width; for the
                 ' replace column it is set to 15 pixels. Background colour applies only to replace
                 ' text, and mnuFO only to find options.
-                tst = w
+                panelLeft = w
                 bckColorRC.Enabled = False
                 mnuFO.Enabled = True
             ElseIf c = 1 Then
-                tst = 15
+                panelLeft = 15
                 bckColorRC.Enabled = True
                 mnuFO.Enabled = False
             End If
             y = lstFindReplace.GetCellDisplayRectangle(c, r, False).Top
             h = lstFindReplace.GetCellDisplayRectangle(c, r, False).Height
-            panelFormat.Left = tst
+            panelFormat.Left = panelLeft
             ' Rows whose top is more than 110 pixels down get the panel above them: with y = 200
             ' and h = 22 the panel top is 108. Nearer the top, the panel starts at the row itself.
             If y > 110 Then
@@ -293,18 +272,18 @@ Partial Public Class frmMain
     Sub getSelectedItemsFormatting()
         If Not startFormat Then
             Try
-                Dim oCtrl As DataGridViewCell = lstFindReplace.CurrentCell
+                Dim cell As DataGridViewCell = lstFindReplace.CurrentCell
                 ' A cell whose Style.Font is Nothing throws here and the error is shown; rows
                 ' filled by addWordToGrid always have a font on both text cells.
-                chkBold.Checked = oCtrl.Style.Font.Bold
-                chkItalic.Checked = oCtrl.Style.Font.Italic
-                chkStrike.Checked = oCtrl.Style.Font.Strikeout
-                chkUnderline.Checked = oCtrl.Style.Font.Underline
-                textColorRC.KryptonColorButtonControl.SelectedColor = oCtrl.Style.ForeColor
-                bckColorRC.KryptonColorButtonControl.SelectedColor = oCtrl.Style.BackColor
-                cmbEditText.Text = oCtrl.Value
-                Dim c As Integer = oCtrl.ColumnIndex
-                Dim DGVRow As DataGridViewRow = lstFindReplace.Rows(oCtrl.RowIndex)
+                chkBold.Checked = cell.Style.Font.Bold
+                chkItalic.Checked = cell.Style.Font.Italic
+                chkStrike.Checked = cell.Style.Font.Strikeout
+                chkUnderline.Checked = cell.Style.Font.Underline
+                textColorRC.KryptonColorButtonControl.SelectedColor = cell.Style.ForeColor
+                bckColorRC.KryptonColorButtonControl.SelectedColor = cell.Style.BackColor
+                cmbEditText.Text = cell.Value
+                Dim c As Integer = cell.ColumnIndex
+                Dim DGVRow As DataGridViewRow = lstFindReplace.Rows(cell.RowIndex)
                 ' Search-location options belong to the row, so they load the same for either
                 ' column.
                 mnuMD.Checked = DGVRow.Cells("MainDocument").Value
@@ -346,119 +325,119 @@ Partial Public Class frmMain
                     mnuEngrave.Checked = DGVRow.Cells("ReplaceEngrave").Value
                 End If
                 DGVRow = Nothing
-                oCtrl = Nothing
+                cell = Nothing
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
         End If
     End Sub
-    Private Sub addWordToGrid(ctr As Integer, txtFind As String, txtRep As String, skipCol As Boolean)
+    Private Sub addWordToGrid(rowIndex As Integer, findWord As String, replaceWord As String, skipCol As Boolean)
         Try
-            Dim oCtrl As DataGridViewRow = lstFindReplace.Rows(ctr)
+            Dim row As DataGridViewRow = lstFindReplace.Rows(rowIndex)
             ' With skipCol True, an empty string leaves the existing cell text untouched, so a
             ' row's formatting can be rewritten without clearing its words. With skipCol False,
             ' empty text is written.
-            If Not (skipCol = True And txtFind = "") Then oCtrl.Cells("FindText").Value = txtFind
-            If Not (skipCol = True And txtRep = "") Then oCtrl.Cells("ReplaceText").Value = txtRep
-            Dim TName As String = "Trebuchet MS"
+            If Not (skipCol = True And findWord = "") Then row.Cells("FindText").Value = findWord
+            If Not (skipCol = True And replaceWord = "") Then row.Cells("ReplaceText").Value = replaceWord
+            Dim fName As String = "Trebuchet MS"
             Dim fSize As Single = 9
-            Dim fStype As Drawing.FontStyle = FontStyle.Regular
+            Dim fStyle As Drawing.FontStyle = FontStyle.Regular
             If Not cmbFontNameFind.Text = "Default Font" Then
-                TName = cmbFontNameFind.Text
+                fName = cmbFontNameFind.Text
             End If
             ' Non-numeric size text keeps the current size. A numeric size of zero or less makes
             ' the Font constructor throw ArgumentException; the catch shows it, and the row keeps
             ' only the cells set before the failure.
             If Not cmbFontSizeFind.Text = "Auto" And IsNumeric(cmbFontSizeFind.Text) = True Then fSize = CSng(cmbFontSizeFind.Text)
-            If chkFBold.Checked = True Then fStype = FontStyle.Bold
+            If chkFBold.Checked = True Then fStyle = FontStyle.Bold
             ' FontStyle values are separate bit flags (Bold 1, Italic 2, Underline 4, Strikeout 8)
             ' and each is added at most once, so + acts as Or. Bold, italic and underline give 1 +
             ' 2 + 4 = 7.
-            If chkFItalic.Checked = True Then fStype = fStype + FontStyle.Italic
-            If chkFUnder.Checked = True Then fStype = fStype + FontStyle.Underline
-            If chkFStr.Checked = True Then fStype = fStype + FontStyle.Strikeout
-            oCtrl.Cells("FindText").Style.Font = New Drawing.Font(TName, fSize, fStype)
-            oCtrl.Cells("FindText").Style.ForeColor = txtFColor.SelectedColor
+            If chkFItalic.Checked = True Then fStyle = fStyle + FontStyle.Italic
+            If chkFUnder.Checked = True Then fStyle = fStyle + FontStyle.Underline
+            If chkFStr.Checked = True Then fStyle = fStyle + FontStyle.Strikeout
+            row.Cells("FindText").Style.Font = New Drawing.Font(fName, fSize, fStyle)
+            row.Cells("FindText").Style.ForeColor = txtFColor.SelectedColor
             ' Trebuchet MS and size 9 are written back as "Default Font" and "Auto", so choosing
             ' either explicitly is stored the same as leaving the default.
-            If TName = "Trebuchet MS" Then
-                oCtrl.Cells("FindFontName").Value = "Default Font"
+            If fName = "Trebuchet MS" Then
+                row.Cells("FindFontName").Value = "Default Font"
             Else
-                oCtrl.Cells("FindFontName").Value = TName
+                row.Cells("FindFontName").Value = fName
             End If
-            If fSize = 9 Then oCtrl.Cells("FindFontSize").Value = "Auto" Else oCtrl.Cells("FindFontSize").Value = fSize
-            ' TName and fSize still hold the find values here, so a replace side left on "Default
+            If fSize = 9 Then row.Cells("FindFontSize").Value = "Auto" Else row.Cells("FindFontSize").Value = fSize
+            ' fName and fSize still hold the find values here, so a replace side left on "Default
             ' Font" or "Auto" takes the find font. For example, find Arial 12 with replace
             ' defaults gives the replace cell Arial 12, stored as "Arial" and 12.
             If Not cmbFontNameReplace.Text = "Default Font" Then
-                TName = cmbFontNameReplace.Text
+                fName = cmbFontNameReplace.Text
             End If
             If Not cmbFontSizeReplace.Text = "Auto" And IsNumeric(cmbFontSizeReplace.Text) = True Then fSize = CSng(cmbFontSizeReplace.Text)
             ' Unlike name and size, the style is reset, so find bold, italic, underline or strike
             ' never carry into the replace font.
-            fStype = FontStyle.Regular
-            If chkRBold.Checked = True Then fStype = FontStyle.Bold
-            If chkRItalic.Checked = True Then fStype = fStype + FontStyle.Italic
-            If chkRUnder.Checked = True Then fStype = fStype + FontStyle.Underline
-            If chkRStr.Checked = True Then fStype = fStype + FontStyle.Strikeout
-            oCtrl.Cells("ReplaceText").Style.Font = New Drawing.Font(TName, fSize, fStype)
-            oCtrl.Cells("ReplaceText").Style.ForeColor = txtRColor.SelectedColor
+            fStyle = FontStyle.Regular
+            If chkRBold.Checked = True Then fStyle = FontStyle.Bold
+            If chkRItalic.Checked = True Then fStyle = fStyle + FontStyle.Italic
+            If chkRUnder.Checked = True Then fStyle = fStyle + FontStyle.Underline
+            If chkRStr.Checked = True Then fStyle = fStyle + FontStyle.Strikeout
+            row.Cells("ReplaceText").Style.Font = New Drawing.Font(fName, fSize, fStyle)
+            row.Cells("ReplaceText").Style.ForeColor = txtRColor.SelectedColor
 
-            If TName = "Trebuchet MS" Then
-                oCtrl.Cells("ReplaceFontName").Value = "Default Font"
+            If fName = "Trebuchet MS" Then
+                row.Cells("ReplaceFontName").Value = "Default Font"
             Else
-                oCtrl.Cells("ReplaceFontName").Value = TName
+                row.Cells("ReplaceFontName").Value = fName
             End If
 
-            If fSize = 9 Then oCtrl.Cells("ReplaceFontSize").Value = "Auto" Else oCtrl.Cells("ReplaceFontSize").Value = fSize
+            If fSize = 9 Then row.Cells("ReplaceFontSize").Value = "Auto" Else row.Cells("ReplaceFontSize").Value = fSize
 
-            oCtrl.Cells("FindinHighlighted").Value = chkFindInHighlight.Checked
-            oCtrl.Cells("MatchCase").Value = chkOneMC.Checked
-            oCtrl.Cells("MatchWhole").Value = chkOneMW.Checked
-            oCtrl.Cells("Wildcard").Value = chkWildCard.Checked
-            oCtrl.Cells("FindStrike").Value = chkFStr.Checked
-            oCtrl.Cells("FindDoubleStrike").Value = chkFDblStr.Checked
-            oCtrl.Cells("FindHidden").Value = chkFHidden.Checked
-            oCtrl.Cells("FindSmallCaps").Value = chkFSmall.Checked
-            oCtrl.Cells("FindAllCaps").Value = chkFAll.Checked
-            oCtrl.Cells("FindSubscript").Value = chkFSub.Checked
-            oCtrl.Cells("FindSuperscript").Value = chkFSup.Checked
+            row.Cells("FindinHighlighted").Value = chkFindInHighlight.Checked
+            row.Cells("MatchCase").Value = chkOneMC.Checked
+            row.Cells("MatchWhole").Value = chkOneMW.Checked
+            row.Cells("Wildcard").Value = chkWildCard.Checked
+            row.Cells("FindStrike").Value = chkFStr.Checked
+            row.Cells("FindDoubleStrike").Value = chkFDblStr.Checked
+            row.Cells("FindHidden").Value = chkFHidden.Checked
+            row.Cells("FindSmallCaps").Value = chkFSmall.Checked
+            row.Cells("FindAllCaps").Value = chkFAll.Checked
+            row.Cells("FindSubscript").Value = chkFSub.Checked
+            row.Cells("FindSuperscript").Value = chkFSup.Checked
             If txtRColor.SelectedColor.IsEmpty = True Or chkNoFC.Checked = True Then
-                oCtrl.Cells("Extra").Value = True
+                row.Cells("Extra").Value = True
             Else
-                oCtrl.Cells("Extra").Value = False
+                row.Cells("Extra").Value = False
             End If
-            oCtrl.Cells("MainDocument").Value = chkMD.Checked
-            oCtrl.Cells("HeaderFooter").Value = chkHF.Checked
-            oCtrl.Cells("TextFrame").Value = chkTF.Checked
-            oCtrl.Cells("FootNotes").Value = chkFootnotes.Checked
-            oCtrl.Cells("SoundLikeEnglish").Value = chkSLE.Checked
-            oCtrl.Cells("AllForm").Value = chkFAWE.Checked
-            oCtrl.Cells("FindShadow").Value = chkFShadow.Checked
-            oCtrl.Cells("FindOutline").Value = chkFOutline.Checked
-            oCtrl.Cells("FindEmboss").Value = chkFEmboss.Checked
-            oCtrl.Cells("FindEngrave").Value = chkFEngrave.Checked
-            oCtrl.Cells("Normalize").Value = chkNormalText.Checked
-            oCtrl.Cells("ReplaceDoubleStrike").Value = chkRDblStr.Checked
-            oCtrl.Cells("ReplaceSubs").Value = chkRSub.Checked
-            oCtrl.Cells("ReplaceSupers").Value = chkRSup.Checked
-            oCtrl.Cells("ReplaceSmall").Value = chkRSmall.Checked
-            oCtrl.Cells("ReplaceAll").Value = chkRAll.Checked
-            oCtrl.Cells("ReplaceHidden").Value = chkRHidden.Checked
-            oCtrl.Cells("ReplaceShadow").Value = chkRShadow.Checked
-            oCtrl.Cells("ReplaceOutline").Value = chkROutline.Checked
-            oCtrl.Cells("ReplaceEmboss").Value = chkREmboss.Checked
-            oCtrl.Cells("ReplaceEngrave").Value = chkREngrave.Checked
+            row.Cells("MainDocument").Value = chkMD.Checked
+            row.Cells("HeaderFooter").Value = chkHF.Checked
+            row.Cells("TextFrame").Value = chkTF.Checked
+            row.Cells("FootNotes").Value = chkFootnotes.Checked
+            row.Cells("SoundLikeEnglish").Value = chkSLE.Checked
+            row.Cells("AllForm").Value = chkFAWE.Checked
+            row.Cells("FindShadow").Value = chkFShadow.Checked
+            row.Cells("FindOutline").Value = chkFOutline.Checked
+            row.Cells("FindEmboss").Value = chkFEmboss.Checked
+            row.Cells("FindEngrave").Value = chkFEngrave.Checked
+            row.Cells("Normalize").Value = chkNormalText.Checked
+            row.Cells("ReplaceDoubleStrike").Value = chkRDblStr.Checked
+            row.Cells("ReplaceSubs").Value = chkRSub.Checked
+            row.Cells("ReplaceSupers").Value = chkRSup.Checked
+            row.Cells("ReplaceSmall").Value = chkRSmall.Checked
+            row.Cells("ReplaceAll").Value = chkRAll.Checked
+            row.Cells("ReplaceHidden").Value = chkRHidden.Checked
+            row.Cells("ReplaceShadow").Value = chkRShadow.Checked
+            row.Cells("ReplaceOutline").Value = chkROutline.Checked
+            row.Cells("ReplaceEmboss").Value = chkREmboss.Checked
+            row.Cells("ReplaceEngrave").Value = chkREngrave.Checked
             If bckRColor.SelectedColor.IsEmpty = True Then
-                oCtrl.Cells("TransBG").Value = True
+                row.Cells("TransBG").Value = True
             Else
-                oCtrl.Cells("TransBG").Value = False
+                row.Cells("TransBG").Value = False
             End If
             ' An empty colour leaves this style value unset, so the cell falls back to the grid's
             ' default background; TransBG above records the same case as True.
-            oCtrl.Cells("ReplaceText").Style.BackColor = bckRColor.SelectedColor
-            oCtrl.Cells("Empty").Value = chkEmpty.Checked
-            oCtrl = Nothing
+            row.Cells("ReplaceText").Style.BackColor = bckRColor.SelectedColor
+            row.Cells("Empty").Value = chkEmpty.Checked
+            row = Nothing
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -472,12 +451,10 @@ Partial Public Class frmMain
             txtFindWord.Focus()
             Exit Sub
         End If
-        Dim CurrentRow As Integer
         lstFindReplace.Rows.Add(1)
         ' Count - 1 is the row just added only while the grid shows no new-row placeholder
         ' (AllowUserToAddRows False); otherwise the placeholder is last.
-        CurrentRow = lstFindReplace.Rows.Count - 1
-        addWordToGrid(CurrentRow, txtFindWord.Text, txtReplaceWord.Text, False)
+        addWordToGrid(lstFindReplace.Rows.Count - 1, txtFindWord.Text, txtReplaceWord.Text, False)
         txtFindWord.Text = ""
         txtReplaceWord.Text = ""
         ' The count includes every row in the grid, not just the one added.

@@ -45,7 +45,7 @@ Partial Public Class frmMain
     ''' Needs at least one file. It works out the output folder and suffix, turns frmOption into a
     ''' small progress panel, then runs startProcess on this thread.
     ''' </summary>
-    Friend Sub startSearchReplace(ByVal progressFiles As Label, ByVal progressWords As Label, ByVal pbFiles As ProgressBar, ByVal pbWords As ProgressBar, ByVal progressPrecentage As Label)
+    Friend Sub startSearchReplace(ByVal progressFiles As Label, ByVal progressWords As Label, ByVal pbFiles As ProgressBar, ByVal pbWords As ProgressBar, ByVal progressPercentage As Label)
         If Me.lstFiles.Items.Count = 0 Then
             MsgBox(Me.lstAlertBox.Items(3), MsgBoxStyle.Exclamation, Me.lstAlertBox.Items(63))
             ' Clearing CancelButton here and in the handlers below stops Esc from being routed to
@@ -78,20 +78,20 @@ Partial Public Class frmMain
                 ' follows: two for YesNo and OKCancel, one for OK.
                 MessageBoxPatcher.PatchMsgBox(New String() {Me.lstAlertBox.Items(64).ToString, Me.lstAlertBox.Items(65).ToString})
                 If MsgBox(Me.lstAlertBox.Items(17), MsgBoxStyle.YesNo, Me.lstAlertBox.Items(63)) = MsgBoxResult.Yes Then
-                    suffiX = ""
+                    suffix = ""
                 Else
                     frmOption.Close()
                     Exit Sub
                 End If
             Else
                 ' Without the same-folder option, an empty suffix still becomes "_".
-                suffiX = "_"
+                suffix = "_"
 
 
             End If
         Else
             ' A typed suffix gets a leading underscore, so "v2" becomes "_v2".
-            suffiX = "_" & frmOption.txtSuffix.Text
+            suffix = "_" & frmOption.txtSuffix.Text
         End If
 
 
@@ -107,7 +107,7 @@ Partial Public Class frmMain
         ' Update and DoEvents let the panel paint before startProcess holds the UI thread.
         Me.Update()
         Application.DoEvents()
-        startProcess(progressFiles, progressWords, pbFiles, pbWords, progressPrecentage)
+        startProcess(progressFiles, progressWords, pbFiles, pbWords, progressPercentage)
 
         ' The log toolbar button is enabled only after a run has finished.
         Me.tlbLogFile.Enabled = True
@@ -356,7 +356,7 @@ Partial Public Class frmMain
         tlbImportWordsWithFormat.PerformClick()
     End Sub
 
-    Private Sub OpenTargetFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuOpenTarget.Click
+    Private Sub mnuOpenTarget_Click(sender As Object, e As EventArgs) Handles mnuOpenTarget.Click
 
 
         Me.panelFormat.Visible = False
@@ -587,7 +587,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub TableLayoutPanel3_Leave(sender As Object, e As EventArgs) Handles tblFormatting.Leave
+    Private Sub tblFormatting_Leave(sender As Object, e As EventArgs) Handles tblFormatting.Leave
         RemoveSelected = False
 
     End Sub
@@ -823,18 +823,18 @@ Partial Public Class frmMain
 
     Private Sub chkOneMW_CheckedChanged(sender As Object, e As EventArgs) Handles chkOneMW.CheckedChanged
         'this handles the find options part of the user marred section
-        Dim lbl As CheckBox = DirectCast(sender, CheckBox)
+        Dim chk As CheckBox = DirectCast(sender, CheckBox)
 
         ' The checkbox caption is used as the option text, so label entries always match the
         ' checkbox text.
-        addOptions(lbl, lbl.Text, lblFindOptions)
+        addOptions(chk, chk.Text, lblFindOptions)
     End Sub
 
     Private Sub chkOneMC_CheckedChanged(sender As Object, e As EventArgs) Handles chkOneMC.CheckedChanged
         'this handles the find options part of the user marred section
-        Dim lbl As CheckBox = DirectCast(sender, CheckBox)
+        Dim chk As CheckBox = DirectCast(sender, CheckBox)
 
-        addOptions(lbl, lbl.Text, lblFindOptions)
+        addOptions(chk, chk.Text, lblFindOptions)
     End Sub
 
 End Class

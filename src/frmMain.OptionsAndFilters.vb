@@ -105,12 +105,12 @@ Partial Public Class frmMain
       End If
    End Sub
    ''' <summary>
-   ''' Clears offOn only when chkBox is checked, and unchecking leaves it alone. Each pair stays
+   ''' Clears partner only when chkBox is checked, and unchecking leaves it alone. Each pair stays
    ''' exclusive because both of its handlers call this with the roles swapped.
    ''' </summary>
-   Public Sub chkOffOn(ByVal chkBox As CheckBox, ByVal offOn As CheckBox)
+   Public Sub chkOffOn(ByVal chkBox As CheckBox, ByVal partner As CheckBox)
       If chkBox.Checked Then
-         offOn.Checked = False
+         partner.Checked = False
       End If
    End Sub
    Private Sub chkFOutline_CheckedChanged(sender As Object, e As EventArgs) Handles chkFOutline.CheckedChanged
@@ -235,10 +235,10 @@ Partial Public Class frmMain
          End If
          ' Inside the With block, an unqualified lstFilesLog still refers to this form's list.
          ' That list is the source being copied into frmLog.
-         For Each itemx As ListViewItem In lstFilesLog.Items
+         For Each logItem As ListViewItem In lstFilesLog.Items
             ' Each entry keeps the source item's Name as its key and Text as its caption, with
             ' image index 0.
-            frmLog.lstFilesLog.Items.Add(itemx.Name, itemx.Text, 0)
+            frmLog.lstFilesLog.Items.Add(logItem.Name, logItem.Text, 0)
          Next
          .ShowDialog()
       End With
@@ -340,25 +340,25 @@ Partial Public Class frmMain
       frmOption.ShowDialog()
    End Sub
    ''' <summary>
-   ''' Appends clones of lv1's items to lv2 without clearing it, so callers clear the target first.
+   ''' Appends clones of sourceList's items to targetList without clearing it, so callers clear the
+   ''' target first.
    ''' </summary>
-   Private Sub CopyListView(ByVal lv1 As ListView, ByVal lv2 As ListView)
+   Private Sub CopyListView(ByVal sourceList As ListView, ByVal targetList As ListView)
       Dim itm, itm2 As ListViewItem
-      For Each itm In lv1.Items
+      For Each itm In sourceList.Items
          itm2 = DirectCast(itm.Clone, ListViewItem)
-         Dim i As ListViewItem = DirectCast(itm2.Clone, ListViewItem)
          For Each lvsi As ListViewItem.ListViewSubItem In itm.SubItems
             itm2.SubItems.Add(New ListViewItem.ListViewSubItem(itm2, lvsi.Text, lvsi.ForeColor, lvsi.BackColor, lvsi.Font))
          Next
-         lv2.Items.Add(itm2)
+         targetList.Items.Add(itm2)
       Next
    End Sub
    ''' <summary>
-   ''' Keeps only the files in lstOriginalBackup whose extension appears in chkExtension. It always
+   ''' Keeps only the files in lstOriginalBackup whose extension appears in extensionList. It always
    ''' starts from the full backup rather than the current lstFiles, so a second filter replaces the
    ''' first instead of narrowing it.
    ''' </summary>
-   Public Sub filterListAsExtension(ByVal labelProgress As Label, ByVal chkExtension As String)
+   Public Sub filterListAsExtension(ByVal labelProgress As Label, ByVal extensionList As String)
       Try
          stopProcess = False
          statusBar.Visible = True
@@ -371,14 +371,13 @@ Partial Public Class frmMain
          ' filter matches nothing.
          CopyListView(lstFiles, lstTemp)
          lstFiles.Items.Clear()
-         Dim extensionPath, extensionName As String
+         Dim extensionName As String
          For Each item As ListViewItem In lstOriginalBackup.Items
-            extensionPath = Path.GetExtension(item.Text).ToLower
-            extensionName = extensionPath & "/"
-            ' chkExtension is a list of extensions, each ending in "/", such as ".docx/.doc/".
+            extensionName = Path.GetExtension(item.Text).ToLower & "/"
+            ' extensionList is a list of extensions, each ending in "/", such as ".docx/.doc/".
             ' Adding "/" to the file's extension stops a prefix match: ".doc/" is found in that
             ' list, but a ".doc" file is not matched by ".docx/" alone.
-            If chkExtension.Contains(extensionName) Then
+            If extensionList.Contains(extensionName) Then
                ' A clone is added because a ListViewItem can belong to only one ListView, and the
                ' original stays in lstOriginalBackup.
                lstFiles.Items.Add(item.Clone)
@@ -491,14 +490,14 @@ Partial Public Class frmMain
                Else
                   ' In this branch customText is not used, and any digit in the name excludes the
                   ' file.
-                  Dim isValue As Boolean = False
+                  Dim hasDigit As Boolean = False
                   For Each value As Char In itemName
                      If IsNumeric(value) = True Then
-                        isValue = True
+                        hasDigit = True
                         Exit For
                      End If
                   Next
-                  If isValue = False Then
+                  If hasDigit = False Then
                      lstFiles.Items.Add(item.Clone)
                      labelProgress.Text = lstAlertBox.Items(43) & _
                         vbNewLine & item.Text
@@ -574,7 +573,7 @@ Partial Public Class frmMain
    Handles tlbQuit.Click
       Me.Close()
    End Sub
-   Public Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) _
+   Public Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) _
    Handles Me.Resize
       ' If a column index is out of range, the exception is ignored and any width already set
       ' stays.

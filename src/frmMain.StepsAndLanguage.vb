@@ -370,7 +370,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' One handler serves all six language items; each item's Tag holds its language code.
     ''' </summary>
-    Private Sub tlbEn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishMenuItem.Click, FrenchMenuItem.Click, GermanMenuItem.Click, PortugueseMenuItem.Click, SpanishMenuItem.Click, HindiMenuItem.Click
+    Private Sub LanguageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishMenuItem.Click, FrenchMenuItem.Click, GermanMenuItem.Click, PortugueseMenuItem.Click, SpanishMenuItem.Click, HindiMenuItem.Click
         Dim oTlb As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         setDefaultLanguage(oTlb)
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class frmMain
     Private transparentBG As Boolean = True
 
     Private FileToProcess As String = ""
-    Private FileExtenstion As String = ""
+    Private FileExtension As String = ""
 
     Private _currentListViewItem As System.Windows.Forms.ListViewItem = Nothing
 
