@@ -5,12 +5,12 @@ Public Class frmLog
         ' empty here.
         If lstFilesLog.SelectedItems.Count > 0 Then
             Dim dgCounter As Integer
-            Dim tempIndex As Integer = lstFilesLog.SelectedItems(0).Index
+            Dim fileIndex As Integer = lstFilesLog.SelectedItems(0).Index
             With lstStatusLog
                 For dgCounter = 0 To .Rows.Count - 1
                     ' Grid row n shows logArray(file, n) in the third column, so logArray needs an
                     ' entry for every grid row.
-                    .Rows(dgCounter).Cells(2).Value = GlobalVariables.logArray(tempIndex, dgCounter)
+                    .Rows(dgCounter).Cells(2).Value = GlobalVariables.logArray(fileIndex, dgCounter)
                 Next
 
             End With
@@ -19,10 +19,10 @@ Public Class frmLog
 
     Private Sub lstFilesLog_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lstFilesLog.MouseDoubleClick
         ' The first column holds the file's name inside the output folder.
-        Dim tempFile As String = GlobalVariables.pathNew + "\" + lstFilesLog.Items(lstFilesLog.SelectedIndices(0)).SubItems(0).Text
+        Dim outputFilePath As String = GlobalVariables.pathNew + "\" + lstFilesLog.Items(lstFilesLog.SelectedIndices(0)).SubItems(0).Text
 
         Try
-            Process.Start(tempFile)
+            Process.Start(outputFilePath)
 
         Catch ex As Exception
 

@@ -404,7 +404,7 @@ Partial Public Class frmMain
     Private Sub btnUpdateText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUpdateText.Click
 #Enable Warning IDE1006 ' Naming Styles
 
-        applyTextUpdateToSelectedCells()
+        applyTextUpdateToCurrentCell()
 
     End Sub
 #Disable Warning IDE1006 ' Naming Styles

@@ -9,18 +9,17 @@ Partial Public Class frmMain
     ''' the indexes below line up. Under On Error Resume Next, a field that is
     ''' missing or fails to convert leaves its cell as it was, and the remaining cells still load.
     ''' </summary>
-    Private Sub AddWordsFromSavedFiles(ByVal str As String, ByVal ctr As Integer, ByVal wdOnly As Boolean)
+    Private Sub AddWordsFromSavedFiles(ByVal record As String, ByVal rowIndex As Integer, ByVal wordsOnly As Boolean)
         On Error Resume Next
-        Dim sFields() As String = {"|"}
-        Dim words() As Object = str.Split(sFields, StringSplitOptions.None)
+        Dim words() As Object = record.Split(New String() {"|"}, StringSplitOptions.None)
         ' When only words are wanted, just field 0 (find text) and field 9 (replace text) are
         ' read. Both get the same Trebuchet MS 9pt regular black-on-white look that Clear
         ' Formatting applies.
-        If wdOnly Then
+        If wordsOnly Then
             Dim fnt As String = "Trebuchet MS"
             Dim size As Single = 9
             Dim fntstyle As FontStyle = FontStyle.Regular
-            With lstFindReplace.Rows(ctr)
+            With lstFindReplace.Rows(rowIndex)
                 .Cells("FindText").Value = words(0)
                 .Cells("FindText").Style.Font = New Font(fnt, size, fntstyle)
                 .Cells("FindText").Style.ForeColor = Color.Black
@@ -43,7 +42,7 @@ Partial Public Class frmMain
             Dim fnt As String = CType(words(7), String)
             Dim size As Single = words(8)
             Dim fntstyle As FontStyle = FontStyle.Regular
-            With lstFindReplace.Rows(ctr)
+            With lstFindReplace.Rows(rowIndex)
                 ' Flags combine with Or, so fields 1 and 2 both true give Bold Or Italic.
                 If CBool(words(1)) Then fntstyle = fntstyle Or FontStyle.Bold '--------------------------1-------------------------
                 If CBool(words(2)) Then fntstyle = fntstyle Or FontStyle.Italic '--------------------------2-------------------------
@@ -317,11 +316,11 @@ Partial Public Class frmMain
         End If
         Try
             lstFinalFiles.Items.Clear()
-            Dim temp As ListViewItem
-            For Each temp In lstFiles.Items
+            Dim fileItem As ListViewItem
+            For Each fileItem In lstFiles.Items
                 ' Overload Add(key, text, imageIndex): sub-item 1 becomes the item key, the item
                 ' text is shown, and image 0 is used.
-                lstFinalFiles.Items.Add(temp.SubItems(1).Text, temp.Text, 0)
+                lstFinalFiles.Items.Add(fileItem.SubItems(1).Text, fileItem.Text, 0)
                 ' Adds an empty second column to each final file row.
                 lstFinalFiles.Items(lstFinalFiles.Items.Count - 1).SubItems.Add("")
             Next
@@ -371,11 +370,10 @@ Partial Public Class frmMain
     ''' One handler serves all six language items; each item's Tag holds its language code.
     ''' </summary>
     Private Sub LanguageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishMenuItem.Click, FrenchMenuItem.Click, GermanMenuItem.Click, PortugueseMenuItem.Click, SpanishMenuItem.Click, HindiMenuItem.Click
-        Dim oTlb As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
-        setDefaultLanguage(oTlb)
+        setDefaultLanguage(CType(sender, ToolStripMenuItem))
     End Sub
 
-    Public Sub setDefaultLanguage(ByVal oTlb As ToolStripMenuItem)
+    Public Sub setDefaultLanguage(ByVal languageItem As ToolStripMenuItem)
         Try
             'write to registery folder
             MessageBoxPatcher.PatchMsgBox(New String() {CStr(lstAlertBox.Items(64)), CStr(lstAlertBox.Items(65))})
@@ -383,7 +381,7 @@ Partial Public Class frmMain
             If MsgBox(lstAlertBox.Items(0), MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Sub
             ' Set before the registry is opened, so if the key cannot be opened, the in-memory
             ' value is already changed but nothing is saved and no restart happens.
-            GlobalVariables.DefaultLanguage = oTlb.Tag
+            GlobalVariables.DefaultLanguage = languageItem.Tag
             'write language in registry folder
 
             Dim key As RegistryKey

@@ -167,7 +167,7 @@ Partial Public Class frmMain
     Sub applyFontStyleToSelectedCells()
 
     End Sub
-    Sub applyTextUpdateToSelectedCells()
+    Sub applyTextUpdateToCurrentCell()
         ' Blank or whitespace-only text leaves the cell unchanged.
         If cmbEditText.Text.Trim() = "" Or String.IsNullOrEmpty(cmbEditText.Text) Then Exit Sub
 
@@ -343,9 +343,8 @@ Partial Public Class frmMain
 
                 rtfWordList.Text = "" 'reset
                 rtfWordList.Text = IO.File.ReadAllText(OpenFileDialog1.FileName, System.Text.Encoding.Unicode)
-                Dim docContent As String = rtfWordList.Text
                 'Break row by "|#-#|"
-                Dim arrLoadedWords() As String = docContent.Split(New String() {"|#-#|"}, System.StringSplitOptions.RemoveEmptyEntries)
+                Dim arrLoadedWords() As String = rtfWordList.Text.Split(New String() {"|#-#|"}, System.StringSplitOptions.RemoveEmptyEntries)
 
                 'Preparations before Loading
                 If frmOption.chkAppendWords.Checked = True Then
@@ -362,7 +361,7 @@ Partial Public Class frmMain
                 End If
 
                 Dim itmLoadedWords As String
-                Dim totalFiles = lstFindReplace.RowCount
+                Dim totalRows = lstFindReplace.RowCount
                 frmOption.pbFiles.Maximum = lstFindReplace.RowCount
                 For Each itmLoadedWords In arrLoadedWords
 
@@ -374,11 +373,11 @@ Partial Public Class frmMain
                     End If
 
                     rowsAdded += 1
-                    progressLabel.Text = lstAlertBox.Items(30) & rowsAdded & " - " & totalFiles
+                    progressLabel.Text = lstAlertBox.Items(30) & rowsAdded & " - " & totalRows
                     frmOption.pbFiles.Value = rowsAdded
                     ' Math.Round rounds halves to even: 3 of 8 gives 37.5, shown as 38, while 1 of
                     ' 8 gives 12.5, shown as 12.
-                    frmOption.lblProgress.Text = Math.Round((rowsAdded * 100) / totalFiles) & " %"
+                    frmOption.lblProgress.Text = Math.Round((rowsAdded * 100) / totalRows) & " %"
                     lblTotalWord.Text = lstAlertBox.Items(58) & rowsAdded
 
                     ' Lets pending clicks run between rows, which is how a stop request can set
